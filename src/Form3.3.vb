@@ -1,0 +1,388 @@
+Partial Public Class Form3
+    Inherits System.Windows.Forms.Form
+
+#Region "Sub for Unicode to Akhar"
+    ''' <summary>
+    ''' Rebuilds TextBox1 from TextBox2 one character at a time. Each character is mapped from the
+    ''' source encoding to the target encoding, and its font, colours and alignment are copied.
+    ''' </summary>
+    Sub akhartosatluj1()
+        TextBox1.Font = New Font("asees", 10, FontStyle.Regular)
+
+        Dim Unicode_Text As String
+        Dim boo As Integer = 0
+        Dim counter As Integer
+        Dim forecolour, backcolour As Color
+        Dim ca, catemp2, catemp3 As Char
+        Dim f As Font
+        Dim Sehaj, Sukha, Sukha2 As Integer
+        Dim SehajChar As Integer
+        Dim CharCode, NextCode, NextNextCode As Integer
+        Dim TextLength As Integer
+        Dim Form1Text As String
+        Dim forecolo As Color
+        Dim icounter As Integer
+
+        ' Both combo boxes need a selection. Otherwise nothing is converted and TextBox2 is not
+        ' padded.
+        If ToolStripComboBox2.SelectedIndex = -1 Then
+            MsgBox("Select Font Which You Want To Convert")
+            ToolStripComboBox2.Focus()
+            Exit Sub
+        ElseIf ToolStripComboBox3.SelectedIndex = -1 Then
+            MsgBox("Select Font in Which You Want To Convert")
+            ToolStripComboBox3.Focus()
+            Exit Sub
+        End If
+
+        forecolo = Nothing
+
+        forecolour = Nothing
+        f = New Font("asees", 10, FontStyle.Regular)
+        Unicode_Text = ""
+
+        ' Three spaces are appended so that the look-ahead at counter + 1 and counter + 2 stays
+        ' inside the string. The padding stays in TextBox2 after the run.
+        TextBox2.AppendText("   ")
+        TextBox1.Clear()
+
+        TextLength = Len(TextBox2.Text)
+        Form1Text = TextBox2.Text
+
+        ' The loop stops at TextLength - 3. For "ab" the padded length is 5, so counter runs from
+        ' 0 to 2. The first pad space is converted and the last two are used only for look-ahead.
+        For counter = 0 To TextLength - 3
+
+            TextBox2.SelectionStart = counter
+            TextBox2.SelectionLength = 1
+            f = TextBox2.SelectionFont
+            forecolo = TextBox2.SelectionColor
+            forecolour = TextBox2.SelectionBackColor
+            ' The alignment is held as an Integer and converted back implicitly when it is applied
+            ' to TextBox1.
+            icounter = TextBox2.SelectionAlignment
+            ca = Form1Text.Chars(counter)
+
+            CharCode = AscW(ca)
+
+            ' When _convertedText is any GurmukhiLys name, every character is mapped whatever its
+            ' own font is. Otherwise only characters in the source font are mapped, and the rest
+            ' are copied unchanged.
+            If f.Name = _sourceFontName Or _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
+Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+                Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
+                ' Mapped codes from 403 to 454 expand to two output characters, taken from columns
+                ' 0 and 1 of ContextualRules and then passed through ShapeMap.
+                If Sehaj > 402 And Sehaj < 455 Then
+
+                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 0)
+                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
+                    TextBox1.AppendText(ChrW(SehajChar))
+
+                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 1)
+                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
+                    TextBox1.AppendText(ChrW(SehajChar))
+
+                    ' boo = 1 widens the selection set below so that both appended characters get
+                    ' the formatting.
+                    boo = 1
+                    GoTo laststap
+                End If
+                SehajChar = FontTables.ShapeMap(_targetFontIndex, Sehaj)
+
+                ' counter is never above TextLength - 3, so this test always holds and counter + 2
+                ' is always a valid index.
+                If counter < TextLength - 2 Then
+                    catemp2 = Form1Text.Chars(counter + 1)
+                    NextCode = AscW(catemp2)
+                    Sukha = FontTables.CharacterMap(_sourceFontIndex, NextCode)
+                    catemp3 = Form1Text.Chars(counter + 2)
+                    NextNextCode = AscW(catemp3)
+                    Sukha2 = FontTables.CharacterMap(_sourceFontIndex, NextNextCode)
+                End If
+
+
+                ' Pair rules compare mapped codes, not raw characters. The fixed character
+                ' appended here bypasses ShapeMap.
+                If Sehaj = 115 And Sukha = 76 Then
+                    TextBox1.AppendText("ô")
+                    ' Next adds one more, so the second character of the pair is consumed. For
+                    ' example, counter 4 becomes 5 and then 6.
+                    counter = counter + 1
+                    ' Jumping to NextChar skips the formatting block, so merged characters get no
+                    ' font, colour or alignment from the source.
+                    GoTo NextChar
+                ElseIf Sehaj = 75 And Sukha = 76 Then
+                    TextBox1.AppendText("õ")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 103 And Sukha = 76 Then
+                    TextBox1.AppendText("ö")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 106 And Sukha = 76 Then
+                    TextBox1.AppendText("÷")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 80 And Sukha = 76 Then
+                    TextBox1.AppendText("ø")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 108 And Sukha = 76 Then
+                    TextBox1.AppendText("ÿ")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 110 And Sukha = 77 And Sukha2 = 85 Then
+                    TextBox1.AppendText("ù")
+                    counter = counter + 2
+                    GoTo NextChar
+                ElseIf Sehaj = 110 And Sukha = 85 And Sukha2 = 77 Then
+                    TextBox1.AppendText("ù")
+                    counter = counter + 2
+                    GoTo NextChar
+
+                End If
+
+            Else
+                SehajChar = CharCode
+            End If
+            Unicode_Text = Sehaj
+            ' The Integer goes through the String and back into ChrW, which depends on implicit
+            ' conversion.
+            Unicode_Text = SehajChar
+            TextBox1.AppendText(ChrW(Unicode_Text))
+
+laststap:
+
+            ' For example, with an output length of 10 and boo = 1, the selection starts at 8 with
+            ' length 2, which covers the last character or the last two.
+            TextBox1.SelectionStart = TextBox1.Text.Length - 1 - boo
+            TextBox1.SelectionLength = 1 + boo
+            ' boo is reset so that only the next two-character expansion widens the selection.
+            boo = 0
+            If f.Name = _sourceFontName Then
+                ' These target fonts are always set Bold. Other targets keep the source
+                ' character's style.
+                If _targetFontName = "Akhar" Or _targetFontName = "Janmejadr" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Then
+                    TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
+                Else : TextBox1.SelectionFont = New Font(_targetFontName, f.Size, f.Style)
+                End If
+            Else
+                ' Characters that are not in the source font keep their own font name, size and
+                ' style.
+                TextBox1.SelectionFont = New Font(f.Name, f.Size, f.Style)
+            End If
+            ' This runs after the block above, so when it matches it replaces the font set there.
+            If _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
+Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" And _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr" Then
+                TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
+            ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
+Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+                TextBox1.SelectionFont = New Font(_targetFontName, f.Size, f.Style)
+            End If
+
+            ' The colours and alignment are applied to the same selection as the font.
+            TextBox1.SelectionColor = forecolo
+            TextBox1.SelectionBackColor = forecolour
+            TextBox1.SelectionAlignment = icounter
+
+NextChar:
+
+        Next
+
+    End Sub
+#End Region
+
+#Region "Sub for Unicode to Gurmukhi_II or GurmukhiLys-010,GurmukhiLys-020,GurmukhiLys-030,GurmukhiLys-040"
+    ''' <summary>
+    ''' This follows the same scheme as akhartosatluj1 with different pair outputs. Some single
+    ''' codes also expand to several fixed characters.
+    ''' </summary>
+    Sub akhartoGurmukhi_IIGS1()
+        Dim Unicode_Text As String
+        Dim counter As Integer
+        Dim forecolour, backcolour As Color
+        Dim ca, catemp2, catemp3 As Char
+        Dim f As Font
+        Dim Sehaj, Sukha, Sukha2 As Integer
+        Dim SehajChar As Integer
+        Dim OutputChar As Integer
+        Dim CharCode, NextCode, NextNextCode As Integer
+        Dim TextLength As Integer
+        Dim Form1Text As String
+        Dim forecolo As Color
+        Dim icounter As Integer
+
+        If ToolStripComboBox2.SelectedIndex = -1 Then
+            MsgBox("Select Font Which You Want To Convert")
+            ToolStripComboBox2.Focus()
+            Exit Sub
+        ElseIf ToolStripComboBox3.SelectedIndex = -1 Then
+            MsgBox("Select Font in Which You Want To Convert")
+            ToolStripComboBox3.Focus()
+            Exit Sub
+        End If
+        forecolo = Nothing
+
+        forecolour = Nothing
+        f = New Font("asees", 10, FontStyle.Regular)
+        Unicode_Text = ""
+
+        ' This is the same three-space padding used for look-ahead, and it is left in TextBox2
+        ' after the run.
+        TextBox2.AppendText("   ")
+
+        TextBox1.Clear()
+
+        TextLength = Len(TextBox2.Text)
+        Form1Text = TextBox2.Text
+
+        For counter = 0 To TextLength - 3
+
+            TextBox2.SelectionStart = counter
+            TextBox2.SelectionLength = 1
+            f = TextBox2.SelectionFont
+            forecolo = TextBox2.SelectionColor
+            forecolour = TextBox2.SelectionBackColor
+            icounter = TextBox2.SelectionAlignment
+            ca = Form1Text.Chars(counter)
+
+            CharCode = AscW(ca)
+
+            If f.Name = _sourceFontName Or _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
+Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+                Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
+                ' The two-character expansion does not jump away here, so the pair checks below
+                ' still run for that character.
+                If Sehaj > 402 And Sehaj < 455 Then
+
+                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 0)
+                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
+                    TextBox1.AppendText(ChrW(SehajChar))
+
+                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 1)
+                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
+                    TextBox1.AppendText(ChrW(SehajChar))
+                Else
+                    OutputChar = FontTables.ShapeMap(_targetFontIndex, Sehaj)
+                End If
+
+                If counter < TextLength - 2 Then
+                    catemp2 = Form1Text.Chars(counter + 1)
+                    NextCode = AscW(catemp2)
+                    Sukha = FontTables.CharacterMap(_sourceFontIndex, NextCode)
+                    catemp3 = Form1Text.Chars(counter + 2)
+                    NextNextCode = AscW(catemp3)
+                    Sukha2 = FontTables.CharacterMap(_sourceFontIndex, NextNextCode)
+                End If
+
+                ' Pairs are matched on mapped codes. The pair jumps move counter one extra step,
+                ' so both characters are consumed.
+                If Sehaj = 115 And Sukha = 76 Then
+                    TextBox1.AppendText("S")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 75 And Sukha = 76 Then
+                    TextBox1.AppendText("Y")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 103 And Sukha = 76 Then
+                    TextBox1.AppendText("q")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 106 And Sukha = 76 Then
+                    TextBox1.AppendText("Q")
+                    counter = counter + 1
+                    GoTo NextChar
+                ElseIf Sehaj = 80 And Sukha = 76 Then
+                    TextBox1.AppendText("E")
+                    counter = counter + 1
+                    GoTo NextChar
+
+                ElseIf Sehaj = 402 Then
+                    TextBox1.AppendText("n")
+                    TextBox1.AppendText(";")
+                    TextBox1.AppendText("U")
+                    GoTo NextChar
+
+                ElseIf Sehaj = 8230 Then
+                    TextBox1.AppendText("¥")
+                    TextBox1.AppendText("¥")
+                    TextBox1.AppendText("¥")
+                    GoTo NextChar
+
+                ElseIf Sehaj = 162 Then
+                    TextBox1.AppendText("a")
+                    TextBox1.AppendText(":")
+                    GoTo NextChar
+
+                ElseIf Sehaj = 195 Then
+                    TextBox1.AppendText("1")
+                    TextBox1.AppendText("X")
+                    GoTo NextChar
+
+                ElseIf Sehaj = 197 Then
+                    TextBox1.AppendText("1")
+                    TextBox1.AppendText("X")
+                    GoTo NextChar
+
+                End If
+
+            Else
+                ' Characters outside the source font and the GurmukhiLys condition are copied with
+                ' their code unchanged.
+                OutputChar = CharCode
+            End If
+            Unicode_Text = Sehaj
+            Unicode_Text = OutputChar
+            TextBox1.AppendText(ChrW(Unicode_Text))
+
+            TextBox1.SelectionStart = counter
+            TextBox1.SelectionLength = 1
+
+            ' The font rules are the same as in akhartosatluj1: listed targets become Bold, and
+            ' characters not in the source font keep their own font.
+            If f.Name = _sourceFontName Then
+                If _targetFontName = "Akhar" Or _targetFontName = "Janmejadr" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Then
+                    TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
+                Else : TextBox1.SelectionFont = New Font(_targetFontName, f.Size, f.Style)
+                End If
+            Else
+                TextBox1.SelectionFont = New Font(f.Name, f.Size, f.Style)
+            End If
+            ' This runs after the block above, so when it matches it replaces the font chosen
+            ' there.
+            If _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
+Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" And _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr" Then
+                TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
+            ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
+Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+                TextBox1.SelectionFont = New Font(_targetFontName, f.Size, f.Style)
+            End If
+
+            ' The colour and alignment copied from the source character are applied to the current
+            ' selection.
+            TextBox1.SelectionColor = forecolo
+            TextBox1.SelectionBackColor = forecolour
+            TextBox1.SelectionAlignment = icounter
+
+NextChar:
+
+        Next
+
+    End Sub
+#End Region
+
+End Class

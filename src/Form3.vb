@@ -1,0 +1,623 @@
+Partial Public Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox3 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
+
+    Dim _sourceFontIndex As Integer, _targetFontIndex As Integer
+    Dim _sourceFontName As String, _targetFontName As String, _convertedText As String
+
+    Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        If ToolStripComboBox2.SelectedIndex = -1 Then
+            MsgBox("Select Font Which You Want To Convert")
+            ToolStripComboBox2.Focus()
+            Exit Sub
+        End If
+        If ToolStripComboBox3.SelectedIndex = -1 Then
+            MsgBox("Select Font in Which You Want To Convert")
+            ToolStripComboBox3.Focus()
+            Exit Sub
+        End If
+        TextBox1.Font = New Font("asees", 10, FontStyle.Regular)
+        ' TimeOfDay gives clock times, so the message reports start and end times rather than an
+        ' elapsed duration.
+        Dim start_time_string As String = TimeOfDay
+        ' From here on, any runtime error skips the failing statement and execution carries on
+        ' with the next one. A failed lookup or font assignment does not stop the conversion.
+        On Error Resume Next
+        Dim tracker As Int32
+        Dim k_1 As Int32
+        Dim lsize As Integer
+
+        tracker = 0
+        ToolStripProgressBar1.Value = 0
+        ' The bar is filled to 100 before conversion starts; it does not follow the loop's
+        ' progress.
+        For k_1 = 1 To 100
+            ToolStripProgressBar1.Value = k_1
+        Next
+        ' Form2 stays visible during the conversion. Every path, including the four helper
+        ' branches, ends at complete, where it is hidden.
+        Form2.Show()
+        ' Routing order matters. A target index of 149 is checked before a source index of 149, so
+        ' if both are 149 the fonttobasic path wins. Only pairs that match none of these branches
+        ' use the table loop below.
+        If _targetFontIndex = 149 Then
+            GoTo fonttobasic
+        End If
+
+        If _sourceFontIndex = 149 Then
+            GoTo basictofont
+        End If
+
+        Select Case _targetFontIndex
+            Case 35, 139, 150, 156
+                GoTo fonttosatluj
+            Case 63
+                GoTo fonttoGE
+        End Select
+
+        TextBox1.Visible = True
+        If ToolStripComboBox2.SelectedIndex = -1 Then
+            MsgBox("Select Font Which You Want To Convert")
+
+            ToolStripComboBox2.Focus()
+
+            Exit Sub
+
+        End If
+        If ToolStripComboBox3.SelectedIndex = -1 Then
+            MsgBox("Select Font in Which You Want To Convert")
+            ToolStripComboBox3.Focus()
+            Exit Sub
+        End If
+
+        On Error Resume Next
+
+        Dim alig As Integer
+        Dim foreC As New Color, backC As New Color
+        Dim j As Integer
+        Dim s As Char, ca As Font
+        Dim fon As Integer, fon1 As Integer, fon2 As Integer
+        Dim font1 As Integer, font2 As Integer, font3 As Integer
+        Dim out9 As Int32
+        Dim word As String
+        ca = New Font("asees", 10, FontStyle.Regular)
+        word = ""
+        Dim Str As String
+        ' The padding is appended to TextBox2 itself, so it stays in the source box after the run.
+        ' Here the loop runs to lsize - 1, so the padding is converted as well.
+        TextBox2.AppendText("   ")
+        lsize = Len(TextBox2.Text)
+        Str = TextBox2.Text
+        TextBox1.Clear()
+        For j = 0 To lsize - 1
+            TextBox2.SelectionStart = j
+            TextBox2.SelectionLength = 1
+            ca = TextBox2.SelectionFont
+            ' A character with no font name is treated as the source font at 11 pt Bold.
+            If ca.Name = Nothing Then
+                ca = New Font(_sourceFontName, 11, FontStyle.Bold)
+            End If
+            foreC = TextBox2.SelectionColor
+            backC = TextBox2.SelectionBackColor
+            alig = TextBox2.SelectionAlignment
+            s = Str.Chars(j)
+            out9 = AscW(s)
+            ' Only characters in the source font are mapped; others are copied unchanged. When
+            ' _convertedText is one of the GurmukhiLys names, every character is mapped whatever
+            ' its font.
+            If ca.Name = _sourceFontName Or _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+
+                fon = FontTables.CharacterMap(_sourceFontIndex, out9)
+                ' Codes 403 to 455 from CharacterMap are paired entries. Rows 0 and 1 of
+                ' ContextualRules give two codes, and each is mapped through ShapeMap for the
+                ' target, so one source character yields two output characters.
+                If fon > 402 And fon < 456 Then
+                    fon1 = FontTables.ContextualRules(_sourceFontIndex, fon, 0)
+                    fon2 = FontTables.ShapeMap(_targetFontIndex, fon1)
+                    TextBox1.AppendText(ChrW(fon2))
+                    font1 = FontTables.ContextualRules(_sourceFontIndex, fon, 1)
+                    font2 = FontTables.ShapeMap(_targetFontIndex, font1)
+                    TextBox1.AppendText(ChrW(font2))
+                    tracker = 1
+                    GoTo jump2
+                End If
+                font3 = FontTables.ShapeMap(_targetFontIndex, fon)
+            Else
+                ' Characters in any other font keep their code point.
+                font3 = out9
+            End If
+            word = font3
+            TextBox1.AppendText(ChrW(word))
+jump2:
+            ' tracker is 1 only after a paired code appended two characters, so the selection
+            ' widens to cover both and they get the same font and colours. For example, with 10
+            ' characters in TextBox1 and tracker = 1, the selection is start 8, length 2. The
+            ' reset below keeps the next character to a single-character selection.
+            TextBox1.SelectionStart = TextBox1.Text.Length - 1 - tracker
+            TextBox1.SelectionLength = 1 + tracker
+            tracker = 0
+            If ca.Name = _sourceFontName Then
+                On Error Resume Next
+                ' These target fonts are always given Bold style; every other target keeps the
+                ' source character's style.
+                If _targetFontName = "Akhar" Or _targetFontName = "Janmejadr" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Then
+                    TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, FontStyle.Bold)
+
+                Else
+
+                    TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, ca.Style)
+                End If
+            Else
+                ' Characters in any other font also keep their original font, size and style.
+                TextBox1.SelectionFont = New Font(ca.Name, ca.Size, ca.Style)
+            End If
+
+            ' VB gives And higher precedence than Or, so only the last _convertedText test is
+            ' combined with "Akhar". Any other listed target name makes this true by itself. When
+            ' true, it replaces the font set just above with a Bold one.
+            If _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" And _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr" Then
+                TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, FontStyle.Bold)
+
+            ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+
+                TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, ca.Style)
+
+
+            End If
+
+
+            ' Colours and alignment are copied per character, so each output character matches its
+            ' source formatting.
+            TextBox1.SelectionColor = foreC
+            TextBox1.SelectionBackColor = backC
+            TextBox1.SelectionAlignment = alig
+
+        Next
+        GoTo complete
+basictofont:
+        ravvitoakhar1()
+        GoTo complete
+fonttosatluj:
+        akhartosatluj1()
+        GoTo complete
+fonttobasic:
+
+        akhartoravvi1()
+        GoTo complete
+fonttoGE:
+
+        akhartoGurmukhi_IIGS1()
+complete:
+        ToolStripComboBox3.Focus()
+        Form2.Hide()
+        Dim s3 As String
+        Dim end_time_string As String = TimeOfDay
+        s3 = " ਫੌਂਟ ਤਬਦੀਲ ਹੋ ਗਿਆ ਹੈ  " & vbCrLf & " Strat Time " & start_time_string & vbCrLf & " End Time  " & end_time_string
+        MsgBox(s3)
+    End Sub
+    Sub akhartoravvi1()
+        TextBox1.Font = New Font("Asees", 10, FontStyle.Regular)
+        Dim s As Char, s1 As Char, s2 As Char
+
+        Dim f01 As Integer
+        Dim f10 As Integer, f11 As Integer, f12 As Integer, f14 As Integer
+        Dim alig As Integer
+        Dim j As Integer
+        Dim LEE2 As Integer
+
+        Dim result As String, Str As String
+        Dim ro As Integer, ro1 As Integer, tracker As Integer
+        tracker = 0
+        TextBox1.Visible = True
+
+        If ToolStripComboBox2.SelectedIndex = -1 Then
+            MsgBox("Select Font Which You Want To Convert")
+
+            ToolStripComboBox2.Focus()
+            TextBox2.LanguageOption = System.Windows.Forms.RichTextBoxLanguageOptions.AutoFontSizeAdjust
+            Exit Sub
+
+        End If
+
+
+
+        Str = TextBox2.Text & "   "
+
+        ' This base font only shows through where no per-character font is set below.
+        TextBox1.Font = New Font("Raavi", 14, FontStyle.Regular)
+        TextBox1.LanguageOption = System.Windows.Forms.RichTextBoxLanguageOptions.AutoFontSizeAdjust
+
+
+        Dim font1 As Integer
+        Dim font2 As Integer
+
+        Dim aee As New Color
+        Dim aee1 As New Color
+        Dim alig1 As New System.Windows.Forms.TabAlignment
+
+
+        Dim ca As Font
+        Dim word As String
+        ca = New Font("asees", 10, FontStyle.Regular)
+        word = ""
+        Dim out9 As Int32
+
+        TextBox2.AppendText("   ")
+        LEE2 = Len(TextBox2.Text)
+        Str = TextBox2.Text
+        TextBox1.Clear()
+
+
+        ' The loop stops at LEE2 - 3, so two of the three padding spaces are never converted. For
+        ' "ab" plus padding, LEE2 = 5 and j runs 0 to 2.
+        For j = 0 To LEE2 - 3
+            TextBox2.SelectionStart = j
+            TextBox2.SelectionLength = 1
+            ca = TextBox2.SelectionFont
+            aee = TextBox2.SelectionColor
+            aee1 = TextBox2.SelectionBackColor
+            alig = TextBox2.SelectionAlignment
+            s = Str.Chars(j)
+            out9 = AscW(s)
+
+
+            ' Only characters in the source font go through the tables; the rest keep their code
+            ' point (538) and their own font (561).
+            If ca.Name = _sourceFontName Then
+
+                f01 = FontTables.CharacterMap(_sourceFontIndex, out9)
+                If f01 > 402 And f01 < 455 Then
+
+                    ro = FontTables.ContextualRules(_sourceFontIndex, f01, 0)
+                    f10 = FontTables.ModifierMap(0, ro)
+                    ro1 = FontTables.ContextualRules(_sourceFontIndex, f01, 1)
+                    tracker = 1
+                    ' Known ro/ro1 pairs from ContextualRules are matched before the general path.
+                    ' Each match appends a fixed Gurmukhi sequence and skips the ModifierMap
+                    ' output at 323.
+                    If ro = 97 And ro1 = 117 Then
+                        TextBox1.AppendText("ਉ")
+                        GoTo Jump1
+                    End If
+                    If ro = 101 And ro1 = 121 Then
+                        TextBox1.AppendText("ਏ")
+                        GoTo Jump1
+                    End If
+                    If ro = 69 And ro1 = 89 Then
+                        TextBox1.AppendText("ਐ")
+                        GoTo Jump1
+                    End If
+                    If ro = 72 And ro1 = 111 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਹ")
+                        TextBox1.AppendText("ੋ")
+                        GoTo Jump1
+                    End If
+                    If ro = 72 And ro1 = 121 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਹ")
+                        TextBox1.AppendText("ੋ")
+                        GoTo Jump1
+                    End If
+                    If ro = 82 And ro1 = 192 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਰ")
+                        TextBox1.AppendText("ੰ")
+                        GoTo Jump1
+                    End If
+                    If ro = 192 And ro1 = 117 Then
+                        TextBox1.AppendText("ੁ")
+                        TextBox1.AppendText("ੰ")
+                        GoTo Jump1
+                    End If
+                    If ro = 192 And ro1 = 85 Then
+                        TextBox1.AppendText("ੂ")
+                        TextBox1.AppendText("ੰ")
+                        GoTo Jump1
+                    End If
+                    If ro = 83 And ro1 = 117 Then
+                        TextBox1.AppendText("ੁ")
+                        TextBox1.AppendText("ੱ")
+                        GoTo Jump1
+                    End If
+                    If ro = 121 And ro1 = 72 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਹ")
+                        TextBox1.AppendText("ੇ")
+                        GoTo Jump1
+                    End If
+                    If ro = 72 And ro1 = 89 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਹ")
+                        TextBox1.AppendText("ੈ")
+                        GoTo Jump1
+                    End If
+
+                    If ro = 121 And ro1 = 205 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਵ")
+                        TextBox1.AppendText("ੇ")
+                        GoTo Jump1
+                    End If
+
+                    If ro = 89 And ro1 = 205 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਵ")
+                        TextBox1.AppendText("ੈ")
+                        GoTo Jump1
+                    End If
+                    ' General path for a paired code: the first part is emitted through
+                    ' ModifierMap, then the second part, unless ro1 is 82 or 162, which have fixed
+                    ' sequences.
+                    TextBox1.AppendText(ChrW(f10))
+                    If ro1 = 82 Then
+                        TextBox1.AppendText("੍")
+                        TextBox1.AppendText("ਰ")
+                        GoTo Jump1
+                    End If
+                    If ro1 = 162 Then
+                        TextBox1.AppendText("ਾ")
+                        TextBox1.AppendText("ਂ")
+                        GoTo Jump1
+                    End If
+                    ro = FontTables.ModifierMap(0, ro1)
+                    TextBox1.AppendText(ChrW(ro))
+                    GoTo Jump1
+                End If
+
+                ro = FontTables.ModifierMap(0, f01)
+                ' The look-ahead reads j + 1 and j + 2 only while those stay inside the padded
+                ' text. At the last index it is skipped, and f12 and f14 keep the values set for
+                ' an earlier character.
+                If j < LEE2 - 3 Then
+                    s1 = Str.Chars(j + 1)
+                    font1 = AscW(s1)
+                    f12 = FontTables.CharacterMap(_sourceFontIndex, font1)
+
+                    s2 = Str.Chars(j + 2)
+                    font2 = AscW(s2)
+                    f14 = FontTables.CharacterMap(_sourceFontIndex, font2)
+
+                End If
+                If f01 = 162 Then
+                    TextBox1.AppendText("ਾ")
+                    TextBox1.AppendText("ਂ")
+                    GoTo Jump1
+                End If
+                '   ਨਮੂਂ
+                If f01 = 110 And f12 = 77 And f14 = 85 Then
+                    TextBox1.AppendText("ਨ")
+                    TextBox1.AppendText("ੂ")
+                    TextBox1.AppendText("ੰ")
+                    ' Changing the For counter skips the two look-ahead characters already
+                    ' converted; Next then steps past them.
+                    j = j + 2
+
+                    GoTo Jump1
+                End If
+
+                '   ਨਮੰੂਂ
+                If f01 = 110 And f12 = 77 And f14 = 168 Then
+                    TextBox1.AppendText("ਨ")
+                    TextBox1.AppendText("ੂ")
+                    TextBox1.AppendText("ੰ")
+                    j = j + 2
+
+                    GoTo Jump1
+                End If
+
+                ' ਣਿਆਂ   = E w
+                If f01 = 69 And f12 = 119 Then
+                    TextBox1.AppendText("ਆ")
+                    j = j + 1
+
+                    GoTo Jump1
+                End If
+                ' ਣਿਆਂ   = E  ਂ
+                If f01 = 69 And f12 = 162 Then
+                    TextBox1.AppendText("ਆ")
+                    TextBox1.AppendText("ਂ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+                '  ਇ                     i  e
+                If f01 = 105 And f12 = 101 Then
+                    TextBox1.AppendText("ਇ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+                '  ਈ
+                If f01 = 101 And f12 = 73 Then
+                    TextBox1.AppendText("ਈ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+                ' ਉ                    a u
+                If f01 = 97 And f12 = 117 Then
+                    TextBox1.AppendText("ਉ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+                '    ਊ
+                If f01 = 97 And f12 = 85 Then
+                    TextBox1.AppendText("ਊ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+
+                '   ਏ                   e y
+                If f01 = 101 And f12 = 121 Then
+                    TextBox1.AppendText("ਏ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+
+                '   ਐ                   E Y
+                If f01 = 69 And f12 = 89 Then
+                    TextBox1.AppendText("ਐ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+                If f01 = 69 And f12 = 79 Then
+                    TextBox1.AppendText("ਔ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+
+
+                ' These codes stand for subjoined consonants and are written as the virama
+                ' followed by the full consonant.
+                If f01 = 87 Or f01 = 205 Then
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਵ")
+                    GoTo Jump1
+                End If
+
+                If f01 = 206 Then
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਯ")
+                    GoTo Jump1
+                End If
+
+                If f01 = 207 Then
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਯ")
+                    GoTo Jump1
+                End If
+
+                If f01 = 174 Or f01 = 82 Then
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਰ")
+                    GoTo Jump1
+                End If
+
+                If f01 = 402 Then
+                    TextBox1.AppendText("ਨ")
+                    TextBox1.AppendText("ੂ")
+                    TextBox1.AppendText("ੰ")
+                    GoTo Jump1
+                End If
+
+                If f01 = 83 And f12 = 117 Then
+                    TextBox1.AppendText("ੁ")
+                    TextBox1.AppendText("ੱ")
+                    j = j + 1
+
+                    GoTo Jump1
+                End If
+                If f01 = 77 And f12 = 82 Then
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਰ")
+                    TextBox1.AppendText("ੰ")
+                    j = j + 1
+                    GoTo Jump1
+                End If
+
+                If f01 = 77 And f12 = 85 Then
+                    TextBox1.AppendText("ੂ")
+                    TextBox1.AppendText("ੰ")
+                    j = j + 1
+                    GoTo Jump1
+
+                End If
+                ' f12 is the character between the pair. It is emitted first, then the subjoined
+                ' consonant and the vowel sign, and j skips both look-ahead characters.
+                If f01 = 105 And f14 = 82 Then
+                    ro = FontTables.ModifierMap(0, f12)
+                    TextBox1.AppendText(ChrW(ro))
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਰ")
+                    TextBox1.AppendText("ਿ")
+                    j = j + 2
+                    GoTo Jump1
+                End If
+                If f01 = 105 And f14 = 174 Then
+                    ro = FontTables.ModifierMap(0, f12)
+                    TextBox1.AppendText(ChrW(ro))
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਰ")
+                    TextBox1.AppendText("ਿ")
+                    j = j + 2
+                    GoTo Jump1
+                End If
+
+                If f01 = 105 And f14 = 72 Then
+                    ro = FontTables.ModifierMap(0, f12)
+                    TextBox1.AppendText(ChrW(ro))
+
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਹ")
+                    TextBox1.AppendText("ਿ")
+                    j = j + 2
+                    GoTo Jump1
+                End If
+
+                If f01 = 72 Then
+                    TextBox1.AppendText("੍")
+                    TextBox1.AppendText("ਹ")
+                    GoTo Jump1
+                End If
+                ' Unicode value is calculated here
+                ro = FontTables.ModifierMap(0, f01)
+
+                ' When ModifierMap gives 2623, the next source character is read, mapped and
+                ' appended first. ro is appended after it, so these two characters come out in
+                ' swapped order, and j moves past the one consumed.
+                If ro = 2623 Then
+
+                    j = j + 1
+                    s = Str.Chars(j)
+                    out9 = AscW(s)
+                    f01 = FontTables.CharacterMap(_sourceFontIndex, out9)
+
+                    f11 = FontTables.ModifierMap(0, f01)
+                    TextBox1.AppendText(ChrW(f11))
+                End If
+
+
+            Else
+                ro = out9
+            End If
+            result = ro
+
+            TextBox1.AppendText(ChrW(result))
+Jump1:
+            ' When the output holds exactly three characters, all three are formatted together
+            ' from position 0, whatever tracker holds.
+            If TextBox1.Text.Length = 3 Then
+                TextBox1.SelectionStart = 0
+                TextBox1.SelectionLength = 3
+            Else
+                TextBox1.SelectionStart = TextBox1.Text.Length - 1 - tracker
+                TextBox1.SelectionLength = 1 + tracker
+            End If
+
+            tracker = 0
+            If ca.Name = _sourceFontName Then
+
+                On Error Resume Next
+
+                ' Mapped characters take the target font at the source size and style.
+                TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, ca.Style)
+
+
+            Else
+                TextBox1.SelectionFont = New Font(ca.Name, ca.Size, ca.Style)
+            End If
+            TextBox1.SelectionColor = aee
+            TextBox1.SelectionBackColor = aee1
+            TextBox1.SelectionAlignment = alig
+        Next
+
+    End Sub
+End Class
