@@ -51,9 +51,9 @@ Partial Public Class Form3
                 ' target font's row of ShapeMap.
                 b1 = FontTables.ModifierMap(1, halant)
                 k3 = FontTables.ShapeMap(_targetFontIndex, b1)
-                ' The next three characters are mapped only when all three lie before the padding.
-                ' Otherwise a, d, g, k4, k5 and k keep their values from an earlier pass.
-                If i < ku1 - 4 Then
+                ' The next three characters are mapped while the third of them lies within the
+                ' padded text, so the last character of the text gets its own look-ahead too.
+                If i < ku1 - 3 Then
                     a1 = TextBox2.Text(i + 1)
 
                     a = AscW(a1)

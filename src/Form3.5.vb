@@ -5,6 +5,8 @@ Partial Public Class Form3
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents findTextBox1 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
 
@@ -132,6 +134,19 @@ A:
         Else
             TextBox1.SaveFile(sfilen, RichTextBoxStreamType.RichText)
         End If
+    End Sub
+
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+        If (PrintDialog1.ShowDialog() = DialogResult.OK) Then
+            PrintDocument1.Print()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Prints TextBox1, the pane that Save writes, in its font on one page.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        e.Graphics.DrawString(TextBox1.Text, TextBox1.Font, Brushes.Black, e.MarginBounds)
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
@@ -382,6 +397,16 @@ A:
             findi2 = findi + findstr.Length
             TextBox2.SelectionStart = findi
             TextBox2.SelectionLength = findstr.Length
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The text typed into finddialog goes into the find box, and the Find button searches for it.
+    ''' </summary>
+    Private Sub FindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem.Click
+        If (finddialog.ShowDialog() = DialogResult.OK) Then
+            findTextBox1.Text = finddialog.TextBox1.Text
+            ToolStripButton3.PerformClick()
         End If
     End Sub
 
