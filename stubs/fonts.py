@@ -19,9 +19,20 @@ subsetter.subset(latin)
 latin_bytes = io.BytesIO()
 latin.save(latin_bytes)
 
+
+def fit_line_height(font):
+    # Lohit Gurmukhi's lines are taller than Raavi's, and Mono draws nothing in a label too low for a line.
+    scale = font["head"].unitsPerEm / latin["head"].unitsPerEm
+    for table, fields in (("hhea", ("ascent", "descent", "lineGap")),
+                          ("OS/2", ("sTypoAscender", "sTypoDescender", "sTypoLineGap", "usWinAscent", "usWinDescent"))):
+        for field in fields:
+            setattr(font[table], field, round(getattr(latin[table], field) * scale))
+
+
 for name in names:
     if name == "Raavi":
         font = TTFont("/usr/share/fonts/truetype/lohit-punjabi/Lohit-Gurmukhi.ttf")
+        fit_line_height(font)
     else:
         font = TTFont(io.BytesIO(latin_bytes.getvalue()))
     plain = re.sub(r"[^A-Za-z0-9_-]", "", name)
