@@ -223,11 +223,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub HelpOpensAboutAndHowToUse()
-        Dim window = MainWindow()
-        window.AboutFontConverterToolStripMenuItem.PerformClick()
+    Public Sub HelpAboutOpensTheAboutWindow()
+        MainWindow().AboutFontConverterToolStripMenuItem.PerformClick()
         Assert.True(Application.OpenForms.OfType(Of about).Single().Visible)
-        window.HowToUseToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub HelpHowToUseOpensTheHelpWindow()
+        MainWindow().HowToUseToolStripMenuItem.PerformClick()
         Assert.True(Application.OpenForms.OfType(Of Helpform).Single().Visible)
     End Sub
 
