@@ -69,11 +69,7 @@ Friend Module Dialogs
 
     ''' <summary>RTF of text in one font, as File > Open would read it.</summary>
     Function Rtf(ByVal font As String, ByVal text As String) As String
-        Return "{\rtf1{\fonttbl{\f0 " & font & ";}}\f0\fs20 " & Escaped(text) & "}"
-    End Function
-
-    Function Escaped(ByVal text As String) As String
-        Return String.Concat(text.Select(Function(c) If(AscW(c) < 128, c.ToString(), "\u" & AscW(c) & "?")))
+        Return "{\rtf1{\fonttbl{\f0 " & font & ";}}\f0\fs20 " & String.Concat(text.Select(Function(c) If(AscW(c) < 128, c.ToString(), "\u" & AscW(c) & "?"))) & "}"
     End Function
 
     ''' <summary>Puts RTF in the left pane, picks the two fonts and clicks the button; returns the right pane's text.</summary>
