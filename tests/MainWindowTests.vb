@@ -17,6 +17,16 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub OpenOfAFileThatIsNotRtfGivesItsMessage()
+        Dim window = MainWindow()
+        Dim name = TempName() & ".sh"
+        ' Mono's RichTextBox reads most files as RTF without an error; a \' without hex digits stops it.
+        File.WriteAllText(name, "echo 'it'\''s'")
+        Dim messages = Answering(AddressOf window.OpenToolStripMenuItem.PerformClick, FileNamed(name))
+        Assert.Equal({"Please Open rtf  files or copy paste your data"}, messages)
+    End Sub
+
+    <Fact>
     Public Sub OpenWithNoFileGivesItsMessage()
         Dim window = MainWindow()
         Dim messages = Answering(AddressOf window.OpenToolStripMenuItem.PerformClick, Sub(dialog) dialog.Close())
