@@ -10,7 +10,8 @@ Partial Module FontTables
     ''' <summary>
     ''' Fills CharacterMap and ShapeMap with the identity in every font row, and ModifierMap rows 0
     ''' (Akhar code to Unicode) and 1 (Unicode to Akhar code) with the identity, then with the
-    ''' Akhar layout's letters, signs, digits and dandas. fourarr runs after it.
+    ''' Akhar layout's letters, signs, digits and dandas; CharacterMap's Raavi row (149) then takes
+    ''' ModifierMap row 1. fourarr runs after it.
     ''' </summary>
     Public Sub firstarr()
         Dim row As Integer, code As Integer
@@ -160,5 +161,8 @@ Partial Module FontTables
         ModifierMap(1, &H964) = 91
         ModifierMap(0, 93) = &H965
         ModifierMap(1, &H965) = 93
+        For code = 0 To 10000
+            CharacterMap(149, code) = ModifierMap(1, code)
+        Next
     End Sub
 End Module

@@ -38,7 +38,7 @@ Public Class ConvertTests
 
     <Fact>
     Public Sub FastConvertFromRaaviToSatlujTakesTheGurmukhiIIGSCodes()
-        Assert.Equal("Sk ml  ", Fast("Raavi", "Satluj", "sLk ml"))
+        Assert.Equal("Sk ml  ", Fast("Raavi", "Satluj", "ਸ਼ਕ ਮਲ"))
     End Sub
 
     <Fact>
