@@ -23,18 +23,18 @@ Partial Public Class Form3
         Dim col2 As Color
         f1 = New System.Drawing.Font("asees", 10, FontStyle.Regular)
         ss = ""
-        ' This padding is added to the source box itself, so each run lengthens its text by three
-        ' spaces.
-        TextBox2.AppendText("   ")
-        Dim ku1 As Integer = Len(TextBox2.Text)
-        a3 = TextBox2.Text
+        ' This padding goes on a local copy only, so the source box is left unchanged.
+        a3 = TextBox2.Text & "   "
+        Dim ku1 As Integer = Len(a3)
 
 
         TextBox1.Clear()
 
         ' The three padding spaces let the lookahead read up to i + 3 without running past the
-        ' text; the loop stops before reaching most of them.
-        For i As Integer = 0 To ku1 - 3
+        ' text; the loop stops before reaching them.
+        For i As Integer = 0 To ku1 - 4
+            ' The output length before this character's glyphs are appended.
+            Dim ku0 As Integer = Len(TextBox1.Text)
             TextBox2.SelectionStart = i
             TextBox2.SelectionLength = 1
             f1 = TextBox2.SelectionFont
@@ -54,21 +54,21 @@ Partial Public Class Form3
                 ' The next three characters are mapped while the third of them lies within the
                 ' padded text, so the last character of the text gets its own look-ahead too.
                 If i < ku1 - 3 Then
-                    a1 = TextBox2.Text(i + 1)
+                    a1 = a3(i + 1)
 
                     a = AscW(a1)
                     b1 = FontTables.ModifierMap(1, a)
                     k4 = FontTables.ShapeMap(_targetFontIndex, b1)
 
 
-                    d1 = TextBox2.Text(i + 2)
+                    d1 = a3(i + 2)
 
                     d = AscW(d1)
                     b1 = FontTables.ModifierMap(1, d)
                     k5 = FontTables.ShapeMap(_targetFontIndex, b1)
 
 
-                    g1 = TextBox2.Text(i + 3)
+                    g1 = a3(i + 3)
 
                     g = AscW(g1)
                     b1 = FontTables.ModifierMap(1, g)
@@ -235,15 +235,10 @@ Partial Public Class Form3
 3:
             Dim ku As Integer = Len(TextBox1.Text)
 
-            ' After a swapped short-i pair, both appended characters are selected so they share
-            ' the formatting.
-            If a = 2623 Then
-                TextBox1.SelectionStart = ku - 2
-                TextBox1.SelectionLength = 2
-            Else
-                TextBox1.SelectionStart = ku - 1
-                TextBox1.SelectionLength = 1
-            End If
+            ' All the glyphs appended for this character are selected so they share the
+            ' formatting.
+            TextBox1.SelectionStart = ku0
+            TextBox1.SelectionLength = ku - ku0
             If f1.Name = _sourceFontName Then
 
                 ' These target fonts are always set bold, whatever the source style was.

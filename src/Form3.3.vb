@@ -41,17 +41,16 @@ Partial Public Class Form3
         f = New Font("asees", 10, FontStyle.Regular)
         Unicode_Text = ""
 
-        ' Three spaces are appended so that the look-ahead at counter + 1 and counter + 2 stays
-        ' inside the string. The padding stays in TextBox2 after the run.
-        TextBox2.AppendText("   ")
         TextBox1.Clear()
 
-        TextLength = Len(TextBox2.Text)
-        Form1Text = TextBox2.Text
+        ' Three spaces are appended to a copy of the text so that the look-ahead at counter + 1
+        ' and counter + 2 stays inside the string. TextBox2 is left unchanged.
+        Form1Text = TextBox2.Text & "   "
+        TextLength = Len(Form1Text)
 
-        ' The loop stops at TextLength - 3. For "ab" the padded length is 5, so counter runs from
-        ' 0 to 2. The first pad space is converted and the last two are used only for look-ahead.
-        For counter = 0 To TextLength - 3
+        ' The loop stops at TextLength - 4. For "ab" the padded length is 5, so counter runs from
+        ' 0 to 1, and the padding is used only for look-ahead.
+        For counter = 0 To TextLength - 4
 
             TextBox2.SelectionStart = counter
             TextBox2.SelectionLength = 1
@@ -92,7 +91,7 @@ Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Conden
                 End If
                 SehajChar = FontTables.ShapeMap(_targetFontIndex, Sehaj)
 
-                ' counter is never above TextLength - 3, so this test always holds and counter + 2
+                ' counter is never above TextLength - 4, so this test always holds and counter + 2
                 ' is always a valid index.
                 If counter < TextLength - 2 Then
                     catemp2 = Form1Text.Chars(counter + 1)
@@ -174,11 +173,12 @@ laststap:
                 ' style.
                 TextBox1.SelectionFont = New Font(f.Name, f.Size, f.Style)
             End If
-            ' This runs after the block above, so when it matches it replaces the font set there.
-            If _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+            ' This runs after the block above, so when it matches it replaces the font set there:
+            ' for a GurmukhiLys source, the listed targets are Bold and the others keep the style.
+            If (_convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
 Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
 Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" And _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr" Then
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
                 TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
             ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
 Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
@@ -234,16 +234,15 @@ NextChar:
         f = New Font("asees", 10, FontStyle.Regular)
         Unicode_Text = ""
 
-        ' This is the same three-space padding used for look-ahead, and it is left in TextBox2
-        ' after the run.
-        TextBox2.AppendText("   ")
-
         TextBox1.Clear()
 
-        TextLength = Len(TextBox2.Text)
-        Form1Text = TextBox2.Text
+        ' This is the same three-space padding used for look-ahead, on a copy of the text.
+        Form1Text = TextBox2.Text & "   "
+        TextLength = Len(Form1Text)
 
-        For counter = 0 To TextLength - 3
+        For counter = 0 To TextLength - 4
+            ' The output length before this character's output is appended.
+            Dim OutputStart As Integer = TextBox1.Text.Length
 
             TextBox2.SelectionStart = counter
             TextBox2.SelectionLength = 1
@@ -260,8 +259,8 @@ Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldIt
 Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
 Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
                 Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
-                ' The two-character expansion does not jump away here, so the pair checks below
-                ' still run for that character.
+                ' The two-character expansion jumps to laststap, so nothing more is appended for
+                ' that character.
                 If Sehaj > 402 And Sehaj < 455 Then
 
                     SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 0)
@@ -271,6 +270,7 @@ Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Conden
                     SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 1)
                     SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
                     TextBox1.AppendText(ChrW(SehajChar))
+                    GoTo laststap
                 Else
                     OutputChar = FontTables.ShapeMap(_targetFontIndex, Sehaj)
                 End If
@@ -345,8 +345,10 @@ Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Conden
             Unicode_Text = OutputChar
             TextBox1.AppendText(ChrW(Unicode_Text))
 
-            TextBox1.SelectionStart = counter
-            TextBox1.SelectionLength = 1
+laststap:
+            ' Everything appended for this character is selected.
+            TextBox1.SelectionStart = OutputStart
+            TextBox1.SelectionLength = TextBox1.Text.Length - OutputStart
 
             ' The font rules are the same as in akhartosatluj1: listed targets become Bold, and
             ' characters not in the source font keep their own font.
@@ -360,10 +362,10 @@ Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Conden
             End If
             ' This runs after the block above, so when it matches it replaces the font chosen
             ' there.
-            If _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
+            If (_convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
 Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
 Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" And _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr" Then
+Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
                 TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
             ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
 Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _

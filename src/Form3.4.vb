@@ -15,7 +15,8 @@ Partial Public Class Form3
             ' inside the interval shown.
             fth = TimeOfDay
             ' From here to the end of the handler, errors are suppressed. An error inside a
-            ' conversion routine abandons that routine, and execution resumes after the call.
+            ' conversion routine abandons that routine, and execution resumes after the call; the
+            ' error is then shown in place of the times.
             On Error Resume Next
             ToolStripProgressBar1.Value = 0
             Dim m As Int32
@@ -44,6 +45,7 @@ Partial Public Class Form3
             ' afterwards.
             If Err.Number > 0 Then
                 MsgBox(Err.Description)
+                Err.Clear()
             End If
             ' Source 149 with target 156 must be tested before the plain target-156 test, or
             ' akhartosatluj would take that case.
@@ -104,7 +106,11 @@ Partial Public Class Form3
             TextBox1.SelectAll()
             TextBox1.SelectionBackColor = Color.White
             ' Both times come from TimeOfDay converted to strings.
-            MsgBox(" ਫੌਂਟ ਤਬਦੀਲ ਹੋ ਗਿਆ ਹੈ  " & vbNewLine & " Strat Time " & fth & vbNewLine & " End Time  " & ft)
+            If Err.Number > 0 Then
+                MsgBox(Err.Description)
+            Else
+                MsgBox(" ਫੌਂਟ ਤਬਦੀਲ ਹੋ ਗਿਆ ਹੈ  " & vbNewLine & " Strat Time " & fth & vbNewLine & " End Time  " & ft)
+            End If
         End If
     End Sub
 
@@ -130,7 +136,7 @@ Partial Public Class Form3
             Dim akhart As String
             ' The three padding spaces go on a local copy only, so the input box is left
             ' unchanged. They keep c.Chars(i + 1) and c.Chars(i + 2) inside the string. With input
-            ' "ab", n = 5, the loop runs i = 0 to 3, and lookahead happens only for i = 0 and 1.
+            ' "ab", n = 5, and the loop runs i = 0 to 1, over the text alone.
             akhart = TextBox2.Text & "   "
             ' This overrides the font chosen in the click handler, so this output always shows in
             ' Raavi at 14 points.
@@ -140,7 +146,7 @@ Partial Public Class Form3
             n = Len(akhart)
             Dim c As String
             c = akhart
-            For i = 0 To n - 2 Step 1
+            For i = 0 To n - 4 Step 1
                 x = c.Chars(i)
                 val = AscW(x)
                 sat = FontTables.CharacterMap(_sourceFontIndex, val)
@@ -207,9 +213,7 @@ Partial Public Class Form3
                         GoTo skipall
                     End If
                 End If
-                ' Lookahead happens only while i < n - 3. Past that, sat1 and sat2 keep the values
-                ' from the previous iteration, so the pair rules below can still match on stale
-                ' codes near the end of the text.
+                ' Lookahead happens while i < n - 3, which holds for every character of the text.
                 If (i < n - 3) Then
                     x1 = c.Chars(i + 1)
                     val = AscW(x1)
@@ -415,34 +419,32 @@ skipall:
             ToolStripComboBox3.Focus()
             TextBox1.LanguageOption = RichTextBoxLanguageOptions.AutoFontSizeAdjust
         Else
-            ' The padding goes into the input box itself, so every conversion adds four more
-            ' trailing spaces to the user's text. It keeps at least four characters available for
-            ' the lookahead to read.
-            TextBox2.AppendText("    ")
+            ' The four padding spaces go on a local copy only, so the input box is left unchanged.
+            ' They keep at least four characters available for the lookahead to read, and the
+            ' loop stops before them.
             Dim rm As String
             rm = ""
-            n = Len(TextBox2.Text)
+            n = Len(TextBox2.Text) + 4
             Dim c As String
-            c = TextBox2.Text
-            For i = 0 To n - 2 Step 1
+            c = TextBox2.Text & "    "
+            For i = 0 To n - 5 Step 1
                 x = c.Chars(i)
                 val = AscW(x)
                 k = FontTables.ModifierMap(1, val)
                 m = FontTables.ShapeMap(_targetFontIndex, k)
-                ' Lookahead happens only while i < n - 4. Otherwise val1, val2, val3 and sat1 to
-                ' sat3 keep their values from an earlier iteration.
+                ' Lookahead happens while i < n - 4, which holds for every character of the text.
                 If (i < (n - 4)) Then
-                    x1 = TextBox2.Text.Chars(i + 1)
+                    x1 = c.Chars(i + 1)
                     val1 = AscW(x1)
                     rav1 = FontTables.ModifierMap(1, val1)
                     sat1 = FontTables.ShapeMap(_targetFontIndex, rav1)
 
-                    x2 = TextBox2.Text.Chars(i + 2)
+                    x2 = c.Chars(i + 2)
                     val2 = AscW(x2)
                     rav2 = FontTables.ModifierMap(1, val2)
                     sat2 = FontTables.ShapeMap(_targetFontIndex, rav2)
 
-                    x3 = TextBox2.Text.Chars(i + 3)
+                    x3 = c.Chars(i + 3)
                     val3 = AscW(x3)
                     rav3 = FontTables.ModifierMap(1, val3)
                     sat3 = FontTables.ShapeMap(_targetFontIndex, rav3)
@@ -596,16 +598,14 @@ print:
             MsgBox("Select Font Which You Want To Convert")
             ToolStripComboBox2.Focus()
         Else
-            ' The padding goes into the input box itself and keeps c.Chars(i + 2) in range.
-            ' Lookahead stops at i = satlength - 3, so sat1 and sat2 are stale for the last
-            ' character.
-            TextBox2.AppendText("   ")
+            ' The padding goes on a local copy only and keeps c.Chars(i + 2) in range. The loop
+            ' stops before it, so every character of the text gets its lookahead.
             Dim sum As String
             sum = ""
-            satlength = Len(TextBox2.Text)
+            satlength = Len(TextBox2.Text) + 3
             Dim c As String
-            c = TextBox2.Text
-            For i = 0 To satlength - 2 Step 1
+            c = TextBox2.Text & "   "
+            For i = 0 To satlength - 4 Step 1
                 x = c.Chars(i)
                 val = AscW(x)
                 sat = FontTables.CharacterMap(_sourceFontIndex, val)
@@ -692,15 +692,13 @@ skipall:
             MsgBox("Select Font Which You Want To Convert")
             ToolStripComboBox2.Focus()
         Else
-            ' This is the same padding as in akhartosatluj, and it is also written back into the
-            ' input box.
-            TextBox2.Text = TextBox2.Text & "   "
+            ' This is the same padding as in akhartosatluj, also on a local copy only.
             Dim sum As String
             sum = ""
-            satlength = Len(TextBox2.Text)
+            satlength = Len(TextBox2.Text) + 3
             Dim c As String
-            c = TextBox2.Text
-            For i = 0 To satlength - 2 Step 1
+            c = TextBox2.Text & "   "
+            For i = 0 To satlength - 4 Step 1
                 x = c.Chars(i)
                 val = AscW(x)
                 sat = FontTables.CharacterMap(_sourceFontIndex, val)

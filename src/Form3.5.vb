@@ -119,12 +119,13 @@ A:
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
-        On Error Resume Next
+        ' A file that can't be written jumps to A, where its error is shown.
+        On Error GoTo A
         ' sflag is 0 until the first Save; after that Save writes straight to sfilen without
-        ' asking again.
+        ' asking again. Cancelling the dialog saves nothing.
         If (sflag = 0) Then
 
-            SaveFileDialog1.ShowDialog()
+            If (SaveFileDialog1.ShowDialog() <> DialogResult.OK) Then Exit Sub
             ' ".rtf" is always appended to the chosen name, so "notes" is saved as "notes.rtf".
             ' The message shows the name without the extension.
             TextBox1.SaveFile(SaveFileDialog1.FileName & ".rtf", RichTextBoxStreamType.RichText)
@@ -134,6 +135,9 @@ A:
         Else
             TextBox1.SaveFile(sfilen, RichTextBoxStreamType.RichText)
         End If
+        Exit Sub
+A:
+        MsgBox(Err.Description)
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
@@ -150,9 +154,11 @@ A:
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-        SaveFileDialog1.ShowDialog()
+        If (SaveFileDialog1.ShowDialog() <> DialogResult.OK) Then Exit Sub
         TextBox1.SaveFile(SaveFileDialog1.FileName & ".rtf", RichTextBoxStreamType.RichText)
         MsgBox("File Is Saved With File Name:" & SaveFileDialog1.FileName)
+        ' Later Saves write to the file chosen here.
+        sfilen = SaveFileDialog1.FileName & ".rtf"
     End Sub
 
     ''' <summary>
@@ -161,7 +167,7 @@ A:
     ''' </summary>
     Dim foucvar As Integer
     Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
-        FontDialog1.ShowDialog()
+        If (FontDialog1.ShowDialog() <> DialogResult.OK) Then Exit Sub
         If foucvar = 1 Then
             TextBox1.SelectionColor = FontDialog1.Color
             ' Only family and size are taken from the dialog, so bold, italic and other styles
@@ -178,14 +184,16 @@ A:
 
     Private Sub BackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackColorToolStripMenuItem.Click
         ' Colour changes need a non-empty selection in the focused pane. Otherwise only the
-        ' message is shown and the dialog never opens.
+        ' message is shown and the dialog never opens. Cancelling the dialog changes nothing.
         If foucvar = 1 And TextBox1.SelectedText.Length > 0 Then
-            ColorDialog1.ShowDialog()
-            TextBox1.SelectionBackColor = ColorDialog1.Color
+            If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
+                TextBox1.SelectionBackColor = ColorDialog1.Color
+            End If
 
         ElseIf foucvar = 2 And TextBox2.SelectedText.Length > 0 Then
-            ColorDialog1.ShowDialog()
-            TextBox2.SelectionBackColor = ColorDialog1.Color
+            If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
+                TextBox2.SelectionBackColor = ColorDialog1.Color
+            End If
         Else
             MsgBox("Please Select The Text First")
 
@@ -194,11 +202,13 @@ A:
 
     Private Sub ForecolorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForecolorToolStripMenuItem.Click
         If foucvar = 1 And TextBox1.SelectedText.Length > 0 Then
-            ColorDialog1.ShowDialog()
-            TextBox1.SelectionColor = ColorDialog1.Color
+            If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
+                TextBox1.SelectionColor = ColorDialog1.Color
+            End If
         ElseIf foucvar = 2 And TextBox2.SelectedText.Length > 0 Then
-            ColorDialog1.ShowDialog()
-            TextBox2.SelectionColor = ColorDialog1.Color
+            If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
+                TextBox2.SelectionColor = ColorDialog1.Color
+            End If
         Else
             MsgBox("Please Select The Text First")
 
@@ -363,24 +373,26 @@ A:
             TextBox2.Redo()
         End If
     End Sub
-    Dim findi, findstr As String
+    Dim findi As String, findstr As String = ""
     Private Sub findTextBox1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles findTextBox1.GotFocus
         findi2 = 0
         ' The box is cleared and given the focused pane's selection font, so typed search text
-        ' appears in the same font as the pane.
+        ' appears in the same font as the pane. A selection in several fonts has no font, and the
+        ' box keeps its own.
         findTextBox1.Text = ""
-        If foucvar = 1 Then
+        If foucvar = 1 And TextBox1.SelectionFont IsNot Nothing Then
             findTextBox1.Font = New Font(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Size)
 
         End If
-        If foucvar = 2 Then
+        If foucvar = 2 And TextBox2.SelectionFont IsNot Nothing Then
             findTextBox1.Font = New Font(TextBox2.SelectionFont.FontFamily, TextBox2.SelectionFont.Size)
 
         End If
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        ' findstr is only set by the find box's TextChanged handler.
+        ' findstr is only set by the find box's TextChanged handler. It starts empty, so Find does
+        ' nothing until a search text is typed.
         On Error Resume Next
         If foucvar = 1 And findstr.Length > 0 Then
             ' Each click continues from findi2, so repeated clicks step through whole-word
@@ -421,11 +433,11 @@ A:
         ' Same as the find box: the replacement text is cleared and shown in the focused pane's
         ' font.
         ToolStripTextBox1.Text = ""
-        If foucvar = 1 Then
+        If foucvar = 1 And TextBox1.SelectionFont IsNot Nothing Then
             ToolStripTextBox1.Font = New Font(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Size)
 
         End If
-        If foucvar = 2 Then
+        If foucvar = 2 And TextBox2.SelectionFont IsNot Nothing Then
             ToolStripTextBox1.Font = New Font(TextBox2.SelectionFont.FontFamily, TextBox2.SelectionFont.Size)
 
         End If

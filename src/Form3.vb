@@ -93,11 +93,10 @@ Partial Public Class Form3
         ca = New Font("asees", 10, FontStyle.Regular)
         word = ""
         Dim Str As String
-        ' The padding is appended to TextBox2 itself, so it stays in the source box after the run.
-        ' Here the loop runs to lsize - 1, so the padding is converted as well.
-        TextBox2.AppendText("   ")
+        ' The padding goes on the local copy only, so the source box is left unchanged, and the
+        ' loop runs to lsize - 1, the end of the text itself.
         lsize = Len(TextBox2.Text)
-        Str = TextBox2.Text
+        Str = TextBox2.Text & "   "
         TextBox1.Clear()
         For j = 0 To lsize - 1
             TextBox2.SelectionStart = j
@@ -162,10 +161,9 @@ jump2:
                 TextBox1.SelectionFont = New Font(ca.Name, ca.Size, ca.Style)
             End If
 
-            ' VB gives And higher precedence than Or, so only the last _convertedText test is
-            ' combined with "Akhar". Any other listed target name makes this true by itself. When
-            ' true, it replaces the font set just above with a Bold one.
-            If _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" And _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr" Then
+            ' For a GurmukhiLys source and one of the listed targets, this replaces the font set
+            ' just above with a Bold one.
+            If (_convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
                 TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, FontStyle.Bold)
 
             ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
@@ -203,7 +201,12 @@ complete:
         Dim s3 As String
         Dim end_time_string As String = TimeOfDay
         s3 = " ਫੌਂਟ ਤਬਦੀਲ ਹੋ ਗਿਆ ਹੈ  " & vbCrLf & " Strat Time " & start_time_string & vbCrLf & " End Time  " & end_time_string
-        MsgBox(s3)
+        ' A conversion routine that stopped on an error gives the error instead of the times.
+        If Err.Number > 0 Then
+            MsgBox(Err.Description)
+        Else
+            MsgBox(s3)
+        End If
     End Sub
     Sub akhartoravvi1()
         TextBox1.Font = New Font("Asees", 10, FontStyle.Regular)
@@ -252,15 +255,15 @@ complete:
         word = ""
         Dim out9 As Int32
 
-        TextBox2.AppendText("   ")
-        LEE2 = Len(TextBox2.Text)
-        Str = TextBox2.Text
+        LEE2 = Len(Str)
         TextBox1.Clear()
 
 
-        ' The loop stops at LEE2 - 3, so two of the three padding spaces are never converted. For
-        ' "ab" plus padding, LEE2 = 5 and j runs 0 to 2.
-        For j = 0 To LEE2 - 3
+        ' The loop stops at LEE2 - 4, so none of the three padding spaces is converted. For
+        ' "ab" plus padding, LEE2 = 5 and j runs 0 to 1.
+        For j = 0 To LEE2 - 4
+            ' The output length before this character's output is appended.
+            Dim outStart As Integer = TextBox1.Text.Length
             TextBox2.SelectionStart = j
             TextBox2.SelectionLength = 1
             ca = TextBox2.SelectionFont
@@ -306,7 +309,7 @@ complete:
                     If ro = 72 And ro1 = 121 Then
                         TextBox1.AppendText("੍")
                         TextBox1.AppendText("ਹ")
-                        TextBox1.AppendText("ੋ")
+                        TextBox1.AppendText("ੇ")
                         GoTo Jump1
                     End If
                     If ro = 82 And ro1 = 192 Then
@@ -376,9 +379,7 @@ complete:
                 End If
 
                 ro = FontTables.ModifierMap(0, f01)
-                ' The look-ahead reads j + 1 and j + 2 only while those stay inside the padded
-                ' text. At the last index it is skipped, and f12 and f14 keep the values set for
-                ' an earlier character.
+                ' The look-ahead reads j + 1 and j + 2, which the padding keeps inside the text.
                 If j < LEE2 - 3 Then
                     s1 = Str.Chars(j + 1)
                     font1 = AscW(s1)
@@ -592,15 +593,9 @@ complete:
 
             TextBox1.AppendText(ChrW(result))
 Jump1:
-            ' When the output holds exactly three characters, all three are formatted together
-            ' from position 0, whatever tracker holds.
-            If TextBox1.Text.Length = 3 Then
-                TextBox1.SelectionStart = 0
-                TextBox1.SelectionLength = 3
-            Else
-                TextBox1.SelectionStart = TextBox1.Text.Length - 1 - tracker
-                TextBox1.SelectionLength = 1 + tracker
-            End If
+            ' Everything appended for this character is selected, so it all gets the formatting.
+            TextBox1.SelectionStart = outStart
+            TextBox1.SelectionLength = TextBox1.Text.Length - outStart
 
             tracker = 0
             If ca.Name = _sourceFontName Then

@@ -30,9 +30,11 @@ Friend Module Dialogs
             Sub()
                 For Each window As Form In Application.OpenForms.Cast(Of Form).Except(before).ToList()
                     If Not window.Modal OrElse Not window.Visible Then Continue For
-                    ' A dialog is answered on the second tick that sees it, once it has finished opening.
+                    ' A message box is answered on the second tick that sees it, once it has finished
+                    ' opening; any other dialog on the twentieth, as Mono's file dialog can hang when
+                    ' answered before it has filled its folder view.
                     seen(window) = If(seen.ContainsKey(window), seen(window), 0) + 1
-                    If seen(window) <> 2 Then Continue For
+                    If seen(window) <> If(window.GetType().Name = "MessageBoxForm", 2, 20) Then Continue For
                     If window.GetType().Name = "MessageBoxForm" Then
                         messages.Add(window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window).ToString())
                         window.Close()

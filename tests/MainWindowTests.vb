@@ -275,4 +275,59 @@ Public Class MainWindowTests
         Dim pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & printed & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Assert.Contains("Printed kml", pdftotext.StandardOutput.ReadToEnd())
     End Sub
+
+    <Fact>
+    Public Sub CancellingSaveOrSaveAsWritesNothingAndSaveAsksAgain()
+        Dim window = MainWindow()
+        window.TextBox1.Text = "kept"
+        Dim cancel As Action(Of Form) = Sub(dialog) dialog.Close()
+        Assert.Empty(Answering(AddressOf window.SaveToolStripMenuItem.PerformClick, cancel))
+        Assert.Empty(Answering(AddressOf window.SaveAsToolStripMenuItem.PerformClick, cancel))
+        Dim name = TempName()
+        Assert.Equal({"File Is Saved With File Name:" & name}, Answering(AddressOf window.SaveToolStripMenuItem.PerformClick, FileNamed(name)))
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsGivesTheErrorAndSaveAsksAgain()
+        Dim window = MainWindow()
+        Dim name = TempName()
+        ' A folder stands where the file would go.
+        Directory.CreateDirectory(name & ".rtf")
+        window.TextBox1.Text = "kept"
+        Dim messages = Answering(AddressOf window.SaveToolStripMenuItem.PerformClick, FileNamed(name))
+        Assert.DoesNotContain("File Is Saved", messages.Single())
+        name = TempName()
+        Assert.Equal({"File Is Saved With File Name:" & name}, Answering(AddressOf window.SaveToolStripMenuItem.PerformClick, FileNamed(name)))
+    End Sub
+
+    <Fact>
+    Public Sub SaveAfterSaveAsWritesTheFileChosenThere()
+        Dim window = MainWindow()
+        Dim first = TempName(), second = TempName()
+        window.TextBox1.Text = "one"
+        Answering(AddressOf window.SaveToolStripMenuItem.PerformClick, FileNamed(first))
+        Answering(AddressOf window.SaveAsToolStripMenuItem.PerformClick, FileNamed(second))
+        window.TextBox1.Text = "two"
+        Answering(AddressOf window.SaveToolStripMenuItem.PerformClick)
+        Assert.Contains("one", File.ReadAllText(first & ".rtf"))
+        Assert.Contains("two", File.ReadAllText(second & ".rtf"))
+    End Sub
+
+    <Fact>
+    Public Sub CancellingTheFontOrColourDialogLeavesTheSelectionAsItIs()
+        Dim window = MainWindow()
+        window.TextBox2.Rtf = Rtf("Akhar", "kml jl")
+        window.TextBox2.Focus()
+        window.TextBox2.Select(0, 3)
+        window.FontDialog1.Font = New Font("Satluj", 16)
+        window.ColorDialog1.Color = Color.Yellow
+        Dim cancel As Action(Of Form) = Sub(dialog) dialog.Close()
+        For Each item In {window.FontToolStripMenuItem, window.BackColorToolStripMenuItem, window.ForecolorToolStripMenuItem}
+            Answering(AddressOf item.PerformClick, cancel)
+        Next
+        window.TextBox2.Select(1, 1)
+        Assert.Equal("Akhar", window.TextBox2.SelectionFont.Name)
+        Assert.NotEqual(Color.Yellow.ToArgb(), window.TextBox2.SelectionBackColor.ToArgb())
+        Assert.NotEqual(Color.Yellow.ToArgb(), window.TextBox2.SelectionColor.ToArgb())
+    End Sub
 End Class
