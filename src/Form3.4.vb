@@ -424,9 +424,9 @@ skipall:
             ' loop stops before them.
             Dim rm As String
             rm = ""
-            n = Len(TextBox2.Text) + 4
             Dim c As String
             c = TextBox2.Text & "    "
+            n = Len(c)
             For i = 0 To n - 5 Step 1
                 x = c.Chars(i)
                 val = AscW(x)
@@ -602,9 +602,9 @@ print:
             ' stops before it, so every character of the text gets its lookahead.
             Dim sum As String
             sum = ""
-            satlength = Len(TextBox2.Text) + 3
             Dim c As String
             c = TextBox2.Text & "   "
+            satlength = Len(c)
             For i = 0 To satlength - 4 Step 1
                 x = c.Chars(i)
                 val = AscW(x)
@@ -695,9 +695,9 @@ skipall:
             ' This is the same padding as in akhartosatluj, also on a local copy only.
             Dim sum As String
             sum = ""
-            satlength = Len(TextBox2.Text) + 3
             Dim c As String
             c = TextBox2.Text & "   "
+            satlength = Len(c)
             For i = 0 To satlength - 4 Step 1
                 x = c.Chars(i)
                 val = AscW(x)

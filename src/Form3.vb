@@ -93,10 +93,10 @@ Partial Public Class Form3
         ca = New Font("asees", 10, FontStyle.Regular)
         word = ""
         Dim Str As String
-        ' The padding goes on the local copy only, so the source box is left unchanged, and the
-        ' loop runs to lsize - 1, the end of the text itself.
-        lsize = Len(TextBox2.Text)
-        Str = TextBox2.Text & "   "
+        ' This loop reads no look-ahead, so the text needs no padding: the source box is left
+        ' unchanged, and the loop runs to lsize - 1, the end of the text itself.
+        Str = TextBox2.Text
+        lsize = Len(Str)
         TextBox1.Clear()
         For j = 0 To lsize - 1
             TextBox2.SelectionStart = j
@@ -219,8 +219,7 @@ complete:
         Dim LEE2 As Integer
 
         Dim result As String, Str As String
-        Dim ro As Integer, ro1 As Integer, tracker As Integer
-        tracker = 0
+        Dim ro As Integer, ro1 As Integer
         TextBox1.Visible = True
 
         If ToolStripComboBox2.SelectedIndex = -1 Then
@@ -284,7 +283,6 @@ complete:
                     ro = FontTables.ContextualRules(_sourceFontIndex, f01, 0)
                     f10 = FontTables.ModifierMap(0, ro)
                     ro1 = FontTables.ContextualRules(_sourceFontIndex, f01, 1)
-                    tracker = 1
                     ' Known ro/ro1 pairs from ContextualRules are matched before the general path.
                     ' Each match appends a fixed Gurmukhi sequence and skips the ModifierMap
                     ' output at 323.
@@ -597,7 +595,6 @@ Jump1:
             TextBox1.SelectionStart = outStart
             TextBox1.SelectionLength = TextBox1.Text.Length - outStart
 
-            tracker = 0
             If ca.Name = _sourceFontName Then
 
                 On Error Resume Next
