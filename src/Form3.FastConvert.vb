@@ -1,7 +1,7 @@
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-    Dim arngi As Integer
+    Dim _arrangement As Integer
     Private Sub ToolStripButton2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         If ToolStripComboBox2.SelectedIndex = -1 Then
             MsgBox("Select Font Which You Want To Convert")
@@ -31,14 +31,14 @@ Partial Public Class Form3
             ' table rows.
             _targetFontIndex = ToolStripComboBox3.SelectedIndex
             _targetFontName = ToolStripComboBox3.Text
-            _sortOrder = 12
+            _outputFontSize = 12
             ' These six font names are shown bold and all others regular. The size comes from
-            ' _sortOrder, which is 12.
+            ' _outputFontSize, which is 12.
             If _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gurbani-Lipi" Then
-                TextBox1.Font = New Font(_targetFontName, _sortOrder, FontStyle.Bold)
+                TextBox1.Font = New Font(_targetFontName, _outputFontSize, FontStyle.Bold)
             Else
                 fontst = Me.GetSafeStyleForFontFamily(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Style)
-                TextBox1.Font = New Font(_targetFontName, _sortOrder, FontStyle.Regular)
+                TextBox1.Font = New Font(_targetFontName, _outputFontSize, FontStyle.Regular)
             End If
 
             ' This reports whatever error has been suppressed so far. Conversion still runs
@@ -787,7 +787,7 @@ skipall:
         ' The tables must be filled before any conversion reads FontTables.
         FontTables.firstarr()
         FontTables.fourarr()
-        arngi = 0
+        _arrangement = 0
         ' The two boxes sit side by side. With Width 1000, each is 485 wide, TextBox2 spans 5 to
         ' 490, and TextBox1 starts at 495. "/" gives a Double that is rounded to even on
         ' assignment, so Width 1001 gives 485.5, which becomes 486.
@@ -802,12 +802,11 @@ skipall:
         TextBox1.Top = 70
     End Sub
 
-    Dim _sortOrder As Integer
+    Dim _outputFontSize As Integer
     Private Sub ToolStripComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox2.SelectedIndexChanged
         ' The combo index is used directly as the font row in FontTables and in the 149/156
         ' checks, so the list order must stay aligned with the table rows.
         _sourceFontIndex = ToolStripComboBox2.SelectedIndex
         _sourceFontName = ToolStripComboBox2.Text
-        _convertedText = ToolStripComboBox2.Text
     End Sub
 End Class

@@ -69,7 +69,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub HorizontalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HorizontalToolStripMenuItem.Click
-        arngi = 1
+        _arrangement = 1
         TextBox2.Width = Me.Width - 25
         ' With Height 700, TextBox2 is 260 high and spans 70 to 330, and TextBox1 starts at 340.
         TextBox2.Height = (((Me.Height - 100) / 2) - 40)
@@ -83,7 +83,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub VerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerticalToolStripMenuItem.Click
-        arngi = 0
+        _arrangement = 0
         ' With Width 830 each pane is 400 wide, and TextBox1 starts at 410, leaving a 5-pixel gap
         ' after TextBox2, which ends at 405.
         TextBox2.Width = (Me.Width - 30) / 2
@@ -115,25 +115,25 @@ A:
     End Sub
 
 
-    Dim sfilen As String, sflag As Integer
+    Dim _savedFileName As String, _saved As Integer
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
         ' A file that can't be written jumps to A, where its error is shown.
         On Error GoTo A
-        ' sflag is 0 until the first Save; after that Save writes straight to sfilen without
-        ' asking again. Cancelling the dialog saves nothing.
-        If (sflag = 0) Then
+        ' _saved is 0 until the first Save; after that Save writes straight to _savedFileName
+        ' without asking again. Cancelling the dialog saves nothing.
+        If (_saved = 0) Then
 
             If (SaveFileDialog1.ShowDialog() <> DialogResult.OK) Then Exit Sub
             ' ".rtf" is always appended to the chosen name, so "notes" is saved as "notes.rtf".
             ' The message shows the name without the extension.
             TextBox1.SaveFile(SaveFileDialog1.FileName & ".rtf", RichTextBoxStreamType.RichText)
             MsgBox("File Is Saved With File Name:" & SaveFileDialog1.FileName)
-            sflag = 1
-            sfilen = SaveFileDialog1.FileName & ".rtf"
+            _saved = 1
+            _savedFileName = SaveFileDialog1.FileName & ".rtf"
         Else
-            TextBox1.SaveFile(sfilen, RichTextBoxStreamType.RichText)
+            TextBox1.SaveFile(_savedFileName, RichTextBoxStreamType.RichText)
         End If
         Exit Sub
 A:
@@ -158,24 +158,24 @@ A:
         TextBox1.SaveFile(SaveFileDialog1.FileName & ".rtf", RichTextBoxStreamType.RichText)
         MsgBox("File Is Saved With File Name:" & SaveFileDialog1.FileName)
         ' Later Saves write to the file chosen here.
-        sfilen = SaveFileDialog1.FileName & ".rtf"
+        _savedFileName = SaveFileDialog1.FileName & ".rtf"
     End Sub
 
     ''' <summary>
     ''' The pane that last had focus: 1 is TextBox1, 2 is TextBox2. It stays 0 until a pane is
     ''' focused, and until then the edit commands do nothing or show the selection message.
     ''' </summary>
-    Dim foucvar As Integer
+    Dim _focusedPane As Integer
     Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
         If (FontDialog1.ShowDialog() <> DialogResult.OK) Then Exit Sub
-        If foucvar = 1 Then
+        If _focusedPane = 1 Then
             TextBox1.SelectionColor = FontDialog1.Color
             ' Only family and size are taken from the dialog, so bold, italic and other styles
             ' chosen there are not applied.
             TextBox1.SelectionFont = New Font(FontDialog1.Font.FontFamily, FontDialog1.Font.Size)
         End If
 
-        If foucvar = 2 Then
+        If _focusedPane = 2 Then
             TextBox2.SelectionColor = FontDialog1.Color
             TextBox2.SelectionFont = New Font(FontDialog1.Font.FontFamily, FontDialog1.Font.Size)
 
@@ -185,12 +185,12 @@ A:
     Private Sub BackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackColorToolStripMenuItem.Click
         ' Colour changes need a non-empty selection in the focused pane. Otherwise only the
         ' message is shown and the dialog never opens. Cancelling the dialog changes nothing.
-        If foucvar = 1 And TextBox1.SelectedText.Length > 0 Then
+        If _focusedPane = 1 And TextBox1.SelectedText.Length > 0 Then
             If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
                 TextBox1.SelectionBackColor = ColorDialog1.Color
             End If
 
-        ElseIf foucvar = 2 And TextBox2.SelectedText.Length > 0 Then
+        ElseIf _focusedPane = 2 And TextBox2.SelectedText.Length > 0 Then
             If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
                 TextBox2.SelectionBackColor = ColorDialog1.Color
             End If
@@ -201,11 +201,11 @@ A:
     End Sub
 
     Private Sub ForecolorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForecolorToolStripMenuItem.Click
-        If foucvar = 1 And TextBox1.SelectedText.Length > 0 Then
+        If _focusedPane = 1 And TextBox1.SelectedText.Length > 0 Then
             If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
                 TextBox1.SelectionColor = ColorDialog1.Color
             End If
-        ElseIf foucvar = 2 And TextBox2.SelectedText.Length > 0 Then
+        ElseIf _focusedPane = 2 And TextBox2.SelectedText.Length > 0 Then
             If (ColorDialog1.ShowDialog() = DialogResult.OK) Then
                 TextBox2.SelectionColor = ColorDialog1.Color
             End If
@@ -241,7 +241,7 @@ A:
     End Sub
 
     Private Sub Form3_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-        If (arngi = 0) Then
+        If (_arrangement = 0) Then
             TextBox2.Width = (Me.Width - 30) / 2
             TextBox2.Height = (Me.Height - 95)
             TextBox2.Left = 5
@@ -267,23 +267,23 @@ A:
     End Sub
 
     Private Sub InsertDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertDateToolStripMenuItem.Click
-        If (foucvar = 1) Then
+        If (_focusedPane = 1) Then
             ' Now.Date has a midnight time, so VB's date-to-string conversion shows only the date,
             ' in the current culture's short format.
             TextBox1.SelectedText = Now.Date
-        ElseIf (foucvar = 2) Then
+        ElseIf (_focusedPane = 2) Then
             TextBox2.SelectedText = Now.Date
         End If
     End Sub
 
     Private Sub InsertTimeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertTimeToolStripMenuItem.Click
-        If (foucvar = 1) Then
+        If (_focusedPane = 1) Then
 
             ' TimeSpan.ToString gives hours, minutes, seconds and fractional seconds, for example
             ' "14:05:09.1234567".
             TextBox1.SelectedText = Now.TimeOfDay.ToString
 
-        ElseIf (foucvar = 2) Then
+        ElseIf (_focusedPane = 2) Then
 
             TextBox2.SelectedText = Now.TimeOfDay.ToString
         End If
@@ -296,12 +296,12 @@ A:
     Dim _clipboardText As String
     Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
 
-        If foucvar = 1 And TextBox1.SelectedText.Length > 0 Then
+        If _focusedPane = 1 And TextBox1.SelectedText.Length > 0 Then
 
             _clipboardText = TextBox1.SelectedText
 
             TextBox1.SelectedText = ""
-        ElseIf foucvar = 2 And TextBox2.SelectedText.Length > 0 Then
+        ElseIf _focusedPane = 2 And TextBox2.SelectedText.Length > 0 Then
 
             _clipboardText = TextBox2.SelectedText
             TextBox2.SelectedText = ""
@@ -314,24 +314,24 @@ A:
     ''' Start offset for the next Find. It is reset to 0 whenever a pane or the find box gets focus
     ''' or the search text changes.
     ''' </summary>
-    Dim findi2 As Integer
+    Dim _findStart As Integer
     Private Sub TextBox2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.GotFocus
-        foucvar = 2
-        findi2 = 0
+        _focusedPane = 2
+        _findStart = 0
     End Sub
 
     Private Sub TextBox1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
-        foucvar = 1
-        findi2 = 0
+        _focusedPane = 1
+        _findStart = 0
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
 
-        If foucvar = 1 And TextBox1.SelectedText.Length > 0 Then
+        If _focusedPane = 1 And TextBox1.SelectedText.Length > 0 Then
 
             _clipboardText = TextBox1.SelectedText
 
-        ElseIf foucvar = 2 And TextBox2.SelectedText.Length > 0 Then
+        ElseIf _focusedPane = 2 And TextBox2.SelectedText.Length > 0 Then
 
             _clipboardText = TextBox2.SelectedText
 
@@ -342,73 +342,73 @@ A:
     End Sub
 
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
-        If foucvar = 1 Then
+        If _focusedPane = 1 Then
 
             TextBox1.SelectedText = _clipboardText
 
-        ElseIf foucvar = 2 Then
+        ElseIf _focusedPane = 2 Then
 
             TextBox2.SelectedText = _clipboardText
         End If
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        If foucvar = 1 Then
+        If _focusedPane = 1 Then
 
             TextBox1.Undo()
 
-        ElseIf foucvar = 2 Then
+        ElseIf _focusedPane = 2 Then
 
             TextBox2.Undo()
         End If
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        If foucvar = 1 Then
+        If _focusedPane = 1 Then
 
             TextBox1.Redo()
 
-        ElseIf foucvar = 2 Then
+        ElseIf _focusedPane = 2 Then
 
             TextBox2.Redo()
         End If
     End Sub
-    Dim findi As String, findstr As String = ""
+    Dim _foundAt As Integer, _findText As String = ""
     Private Sub findTextBox1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles findTextBox1.GotFocus
-        findi2 = 0
+        _findStart = 0
         ' The box is cleared and given the focused pane's selection font, so typed search text
         ' appears in the same font as the pane. A selection in several fonts has no font, and the
         ' box keeps its own.
         findTextBox1.Text = ""
-        If foucvar = 1 And TextBox1.SelectionFont IsNot Nothing Then
+        If _focusedPane = 1 And TextBox1.SelectionFont IsNot Nothing Then
             findTextBox1.Font = New Font(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Size)
 
         End If
-        If foucvar = 2 And TextBox2.SelectionFont IsNot Nothing Then
+        If _focusedPane = 2 And TextBox2.SelectionFont IsNot Nothing Then
             findTextBox1.Font = New Font(TextBox2.SelectionFont.FontFamily, TextBox2.SelectionFont.Size)
 
         End If
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        ' findstr is only set by the find box's TextChanged handler. It starts empty, so Find does
+        ' _findText is only set by the find box's TextChanged handler. It starts empty, so Find does
         ' nothing until a search text is typed.
         On Error Resume Next
-        If foucvar = 1 And findstr.Length > 0 Then
-            ' Each click continues from findi2, so repeated clicks step through whole-word
+        If _focusedPane = 1 And _findText.Length > 0 Then
+            ' Each click continues from _findStart, so repeated clicks step through whole-word
             ' matches. A match at 10 for a 3-character word makes the next search start at 13.
-            findi = TextBox1.Find(findstr, findi2, RichTextBoxFinds.WholeWord)
-            findi2 = findi + findstr.Length
+            _foundAt = TextBox1.Find(_findText, _findStart, RichTextBoxFinds.WholeWord)
+            _findStart = _foundAt + _findText.Length
 
-            TextBox1.SelectionStart = findi
-            TextBox1.SelectionLength = findstr.Length
+            TextBox1.SelectionStart = _foundAt
+            TextBox1.SelectionLength = _findText.Length
 
-        ElseIf foucvar = 2 And findstr.Length > 0 Then
+        ElseIf _focusedPane = 2 And _findText.Length > 0 Then
 
-            findi = TextBox2.Find(findstr, findi2, RichTextBoxFinds.WholeWord)
-            findi2 = findi + findstr.Length
-            TextBox2.SelectionStart = findi
-            TextBox2.SelectionLength = findstr.Length
+            _foundAt = TextBox2.Find(_findText, _findStart, RichTextBoxFinds.WholeWord)
+            _findStart = _foundAt + _findText.Length
+            TextBox2.SelectionStart = _foundAt
+            TextBox2.SelectionLength = _findText.Length
         End If
     End Sub
 
@@ -423,28 +423,28 @@ A:
     End Sub
 
     Private Sub findTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles findTextBox1.TextChanged
-        findi2 = 0
-        findstr = findTextBox1.Text
+        _findStart = 0
+        _findText = findTextBox1.Text
 
     End Sub
 
     Private Sub ToolStripTextBox1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.GotFocus
-        findi2 = 0
+        _findStart = 0
         ' Same as the find box: the replacement text is cleared and shown in the focused pane's
         ' font.
         ToolStripTextBox1.Text = ""
-        If foucvar = 1 And TextBox1.SelectionFont IsNot Nothing Then
+        If _focusedPane = 1 And TextBox1.SelectionFont IsNot Nothing Then
             ToolStripTextBox1.Font = New Font(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Size)
 
         End If
-        If foucvar = 2 And TextBox2.SelectionFont IsNot Nothing Then
+        If _focusedPane = 2 And TextBox2.SelectionFont IsNot Nothing Then
             ToolStripTextBox1.Font = New Font(TextBox2.SelectionFont.FontFamily, TextBox2.SelectionFont.Size)
 
         End If
     End Sub
 
     ''' <summary>
-    ''' This does not check foucvar. Every pane with a non-empty selection gets its selection
+    ''' This does not check _focusedPane. Every pane with a non-empty selection gets its selection
     ''' replaced, so both can change at once.
     ''' </summary>
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click

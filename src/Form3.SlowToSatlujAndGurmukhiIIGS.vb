@@ -64,13 +64,13 @@ Partial Public Class Form3
 
             CharCode = AscW(ca)
 
-            ' When _convertedText is any GurmukhiLys name, every character is mapped whatever its
+            ' When the source font is any GurmukhiLys name, every character is mapped whatever its
             ' own font is. Otherwise only characters in the source font are mapped, and the rest
             ' are copied unchanged.
-            If f.Name = _sourceFontName Or _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
-Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
-Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+            If f.Name = _sourceFontName Or _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
+Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
+Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
+Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
                 Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
                 ' Mapped codes from 403 to 454 expand to two output characters, taken from columns
                 ' 0 and 1 of ContextualRules and then passed through ShapeMap.
@@ -175,15 +175,15 @@ laststap:
             End If
             ' This runs after the block above, so when it matches it replaces the font set there:
             ' for a GurmukhiLys source, the listed targets are Bold and the others keep the style.
-            If (_convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
-Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
-Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
+            If (_sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
+Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
+Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
+Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
                 TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
-            ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
-Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
-Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+            ElseIf _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
+Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
+Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
+Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
                 TextBox1.SelectionFont = New Font(_targetFontName, f.Size, f.Style)
             End If
 
@@ -254,10 +254,10 @@ NextChar:
 
             CharCode = AscW(ca)
 
-            If f.Name = _sourceFontName Or _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
-Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
-Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+            If f.Name = _sourceFontName Or _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
+Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
+Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
+Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
                 Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
                 ' The two-character expansion jumps to laststap, so nothing more is appended for
                 ' that character.
@@ -362,15 +362,15 @@ laststap:
             End If
             ' This runs after the block above, so when it matches it replaces the font chosen
             ' there.
-            If (_convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
-Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
-Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
+            If (_sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
+Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
+Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
+Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
                 TextBox1.SelectionFont = New Font(_targetFontName, f.Size, FontStyle.Bold)
-            ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" _
-Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" _
-Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" _
-Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+            ElseIf _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
+Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
+Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
+Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
                 TextBox1.SelectionFont = New Font(_targetFontName, f.Size, f.Style)
             End If
 

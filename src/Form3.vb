@@ -13,7 +13,7 @@ Partial Public Class Form3
     Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
 
     Dim _sourceFontIndex As Integer, _targetFontIndex As Integer
-    Dim _sourceFontName As String, _targetFontName As String, _convertedText As String
+    Dim _sourceFontName As String, _targetFontName As String
 
     Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         If ToolStripComboBox2.SelectedIndex = -1 Then
@@ -111,10 +111,10 @@ Partial Public Class Form3
             alig = TextBox2.SelectionAlignment
             s = Str.Chars(j)
             out9 = AscW(s)
-            ' Only characters in the source font are mapped; others are copied unchanged. When
-            ' _convertedText is one of the GurmukhiLys names, every character is mapped whatever
-            ' its font.
-            If ca.Name = _sourceFontName Or _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+            ' Only characters in the source font are mapped; others are copied unchanged. When the
+            ' source font is one of the GurmukhiLys names, every character is mapped whatever its
+            ' font.
+            If ca.Name = _sourceFontName Or _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
 
                 fon = FontTables.CharacterMap(_sourceFontIndex, out9)
                 ' Codes 403 to 455 from CharacterMap are paired entries. Rows 0 and 1 of
@@ -163,10 +163,10 @@ jump2:
 
             ' For a GurmukhiLys source and one of the listed targets, this replaces the font set
             ' just above with a Bold one.
-            If (_convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
+            If (_sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide") And (_targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gul-P3Bold" Or _targetFontName = "Gul-P4Bold" Or _targetFontName = "Gul-P5Bold" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmeja2000WB" Or _targetFontName = "Gurbani-Lipi" Or _targetFontName = "Janmejadr") Then
                 TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, FontStyle.Bold)
 
-            ElseIf _convertedText = "GurmukhiLys-010" Or _convertedText = "GurmukhiLys-010Condensed" Or _convertedText = "GurmukhiLys-010Italic" Or _convertedText = "GurmukhiLys-010Thin" Or _convertedText = "GurmukhiLys-010Wide" Or _convertedText = "GurmukhiLys-020" Or _convertedText = "GurmukhiLys-020BoldItaic" Or _convertedText = "GurmukhiLys-020Condensed" Or _convertedText = "GurmukhiLys-020Thin" Or _convertedText = "GurmukhiLys-020Wide" Or _convertedText = "GurmukhiLys-030" Or _convertedText = "GurmukhiLys-030Condensed" Or _convertedText = "GurmukhiLys-030Thin" Or _convertedText = "GurmukhiLys-030Wide" Or _convertedText = "GurmukhiLys-040" Or _convertedText = "GurmukhiLys-040Condensed" Or _convertedText = "GurmukhiLys-040Wide" Then
+            ElseIf _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
 
                 TextBox1.SelectionFont = New Font(_targetFontName, ca.Size, ca.Style)
 
