@@ -25,8 +25,6 @@ Partial Public Class Form3
                 ToolStripProgressBar1.Value = m
             Next
             Form2.Show()
-            Dim fontst As FontStyle
-            fontst = 0
             ' The target index is likewise a FontTables row, so this list's order must match the
             ' table rows.
             _targetFontIndex = ToolStripComboBox3.SelectedIndex
@@ -37,7 +35,7 @@ Partial Public Class Form3
             If _targetFontName = "Akhar" Or _targetFontName = "DRChatrikWeb" Or _targetFontName = "Gul-P1-Bold" Or _targetFontName = "PUN-AdhunikB" Or _targetFontName = "Chatrik" Or _targetFontName = "Gurbani-Lipi" Then
                 TextBox1.Font = New Font(_targetFontName, _outputFontSize, FontStyle.Bold)
             Else
-                fontst = Me.GetSafeStyleForFontFamily(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Style)
+                Me.GetSafeStyleForFontFamily(TextBox1.SelectionFont.FontFamily, TextBox1.SelectionFont.Style)
                 TextBox1.Font = New Font(_targetFontName, _outputFontSize, FontStyle.Regular)
             End If
 
@@ -133,19 +131,17 @@ Partial Public Class Form3
             ToolStripComboBox2.Focus()
             TextBox2.LanguageOption = RichTextBoxLanguageOptions.AutoFontSizeAdjust
         Else
-            Dim akhart As String
-            ' The three padding spaces go on a local copy only, so the input box is left
-            ' unchanged. They keep c.Chars(i + 1) and c.Chars(i + 2) inside the string. With input
-            ' "ab", n = 5, and the loop runs i = 0 to 1, over the text alone.
-            akhart = TextBox2.Text & "   "
             ' This overrides the font chosen in the click handler, so this output always shows in
             ' Raavi at 14 points.
             TextBox1.Font = New Font("Raavi", 14, FontStyle.Regular)
             TextBox1.LanguageOption = RichTextBoxLanguageOptions.AutoFontSizeAdjust
             sum = ""
-            n = Len(akhart)
+            ' The three padding spaces go on a local copy only, so the input box is left
+            ' unchanged. They keep c.Chars(i + 1) and c.Chars(i + 2) inside the string. With input
+            ' "ab", n = 5, and the loop runs i = 0 to 1, over the text alone.
             Dim c As String
-            c = akhart
+            c = TextBox2.Text & "   "
+            n = Len(c)
             For i = 0 To n - 4 Step 1
                 x = c.Chars(i)
                 val = AscW(x)

@@ -16,13 +16,12 @@ Partial Public Class Form3
 
         Dim ch, a1, d1, g1 As Char
         Dim halant, a, d, g, k, k3, k4, k5, b1 As Integer
-        Dim ss, a3 As String
+        Dim a3 As String
         Dim al As TabAlignment
         Dim f1 As Font
         Dim col As Color
         Dim col2 As Color
         f1 = New System.Drawing.Font("asees", 10, FontStyle.Regular)
-        ss = ""
         ' This padding goes on a local copy only, so the source box is left unchanged.
         a3 = TextBox2.Text & "   "
         Dim ku1 As Integer = Len(a3)
@@ -229,9 +228,7 @@ Partial Public Class Form3
                 k3 = halant
             End If
 
-            ' The glyph code is turned into a string here and back into a number by ChrW.
-            ss = k3
-            TextBox1.AppendText(ChrW(ss))
+            TextBox1.AppendText(ChrW(k3))
 3:
             Dim ku As Integer = Len(TextBox1.Text)
 
@@ -257,7 +254,6 @@ Partial Public Class Form3
             TextBox1.SelectionBackColor = col2
             TextBox1.SelectionAlignment = al
         Next
-        ss = ss & ChrW(k3)
     End Sub
 
 End Class

@@ -9,10 +9,9 @@ Partial Public Class Form3
     Sub akhartosatluj1()
         TextBox1.Font = New Font("asees", 10, FontStyle.Regular)
 
-        Dim Unicode_Text As String
         Dim boo As Integer = 0
         Dim counter As Integer
-        Dim forecolour, backcolour As Color
+        Dim forecolour As Color
         Dim ca, catemp2, catemp3 As Char
         Dim f As Font
         Dim Sehaj, Sukha, Sukha2 As Integer
@@ -39,7 +38,6 @@ Partial Public Class Form3
 
         forecolour = Nothing
         f = New Font("asees", 10, FontStyle.Regular)
-        Unicode_Text = ""
 
         TextBox1.Clear()
 
@@ -147,11 +145,7 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
             Else
                 SehajChar = CharCode
             End If
-            Unicode_Text = Sehaj
-            ' The Integer goes through the String and back into ChrW, which depends on implicit
-            ' conversion.
-            Unicode_Text = SehajChar
-            TextBox1.AppendText(ChrW(Unicode_Text))
+            TextBox1.AppendText(ChrW(SehajChar))
 
 laststap:
 
@@ -205,9 +199,8 @@ NextChar:
     ''' codes also expand to several fixed characters.
     ''' </summary>
     Sub akhartoGurmukhi_IIGS1()
-        Dim Unicode_Text As String
         Dim counter As Integer
-        Dim forecolour, backcolour As Color
+        Dim forecolour As Color
         Dim ca, catemp2, catemp3 As Char
         Dim f As Font
         Dim Sehaj, Sukha, Sukha2 As Integer
@@ -232,7 +225,6 @@ NextChar:
 
         forecolour = Nothing
         f = New Font("asees", 10, FontStyle.Regular)
-        Unicode_Text = ""
 
         TextBox1.Clear()
 
@@ -341,9 +333,7 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
                 ' their code unchanged.
                 OutputChar = CharCode
             End If
-            Unicode_Text = Sehaj
-            Unicode_Text = OutputChar
-            TextBox1.AppendText(ChrW(Unicode_Text))
+            TextBox1.AppendText(ChrW(OutputChar))
 
 laststap:
             ' Everything appended for this character is selected.

@@ -89,9 +89,7 @@ Partial Public Class Form3
         Dim fon As Integer, fon1 As Integer, fon2 As Integer
         Dim font1 As Integer, font2 As Integer, font3 As Integer
         Dim out9 As Int32
-        Dim word As String
         ca = New Font("asees", 10, FontStyle.Regular)
-        word = ""
         Dim Str As String
         ' This loop reads no look-ahead, so the text needs no padding: the source box is left
         ' unchanged, and the loop runs to lsize - 1, the end of the text itself.
@@ -135,8 +133,7 @@ Partial Public Class Form3
                 ' Characters in any other font keep their code point.
                 font3 = out9
             End If
-            word = font3
-            TextBox1.AppendText(ChrW(word))
+            TextBox1.AppendText(ChrW(font3))
 jump2:
             ' tracker is 1 only after a paired code appended two characters, so the selection
             ' widens to cover both and they get the same font and colours. For example, with 10
@@ -218,7 +215,7 @@ complete:
         Dim j As Integer
         Dim LEE2 As Integer
 
-        Dim result As String, Str As String
+        Dim Str As String
         Dim ro As Integer, ro1 As Integer
         TextBox1.Visible = True
 
@@ -245,13 +242,10 @@ complete:
 
         Dim aee As New Color
         Dim aee1 As New Color
-        Dim alig1 As New System.Windows.Forms.TabAlignment
 
 
         Dim ca As Font
-        Dim word As String
         ca = New Font("asees", 10, FontStyle.Regular)
-        word = ""
         Dim out9 As Int32
 
         LEE2 = Len(Str)
@@ -587,9 +581,8 @@ complete:
             Else
                 ro = out9
             End If
-            result = ro
 
-            TextBox1.AppendText(ChrW(result))
+            TextBox1.AppendText(ChrW(ro))
 Jump1:
             ' Everything appended for this character is selected, so it all gets the formatting.
             TextBox1.SelectionStart = outStart
