@@ -6,7 +6,7 @@ Partial Module FontTables
     ''' Cells it does not touch keep whatever they held before. If another fill writes one of these
     ''' cells, whichever runs later wins.
     ''' </summary>
-    Public Sub fourarr()
+    Public Sub FillContextualRules()
         ' The largest indices used below are 162 (first), 454 (second) and 1 (third). The array
         ' must therefore be at least (162, 454, 1), or a write throws IndexOutOfRangeException at
         ' run time. That is 163 x 455 x 2 = 148,330 cells, of which this sub fills only a small

@@ -11,9 +11,9 @@ Partial Module FontTables
     ''' Fills CharacterMap and ShapeMap with the identity in every font row, and ModifierMap rows 0
     ''' (Akhar code to Unicode) and 1 (Unicode to Akhar code) with the identity, then with the
     ''' Akhar layout's letters, signs, digits and dandas; CharacterMap's Raavi row (149) then takes
-    ''' ModifierMap row 1. fourarr runs after it.
+    ''' ModifierMap row 1. FillContextualRules runs after it.
     ''' </summary>
-    Public Sub firstarr()
+    Public Sub FillCodeMaps()
         Dim row As Integer, code As Integer
         For row = 0 To 180
             For code = 0 To 10000

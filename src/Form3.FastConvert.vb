@@ -531,7 +531,7 @@ skipall:
                 End If
                 ' 2637 is &HA4D and 2623 is &HA3F. A consonant, &HA4D, a consonant and &HA3F come
                 ' out as the &HA3F shape first, then the base consonant, then the joined form.
-                ' This has to run before the two-character rules at 495 and 500, which would
+                ' This has to run before the two-character 2637 rules below, which would
                 ' otherwise leave the &HA3F shape after the cluster.
                 If val1 = 2637 And val2 = 2608 And val3 = 2623 Then
                     rm = rm & ChrW(sat3) & ChrW(m) & ChrW(FontTables.ShapeMap(_targetFontIndex, 82))
@@ -781,8 +781,8 @@ skipall:
     End Sub
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The tables must be filled before any conversion reads FontTables.
-        FontTables.firstarr()
-        FontTables.fourarr()
+        FontTables.FillCodeMaps()
+        FontTables.FillContextualRules()
         _arrangement = 0
         ' The two boxes sit side by side. With Width 1000, each is 485 wide, TextBox2 spans 5 to
         ' 490, and TextBox1 starts at 495. "/" gives a Double that is rounded to even on

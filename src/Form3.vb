@@ -268,7 +268,7 @@ complete:
 
 
             ' Only characters in the source font go through the tables; the rest keep their code
-            ' point (538) and their own font (561).
+            ' point and their own font.
             If ca.Name = _sourceFontName Then
 
                 f01 = FontTables.CharacterMap(_sourceFontIndex, out9)
@@ -278,8 +278,8 @@ complete:
                     f10 = FontTables.ModifierMap(0, ro)
                     ro1 = FontTables.ContextualRules(_sourceFontIndex, f01, 1)
                     ' Known ro/ro1 pairs from ContextualRules are matched before the general path.
-                    ' Each match appends a fixed Gurmukhi sequence and skips the ModifierMap
-                    ' output at 323.
+                    ' Each match appends a fixed Gurmukhi sequence and skips the general path's
+                    ' ModifierMap output.
                     If ro = 97 And ro1 = 117 Then
                         TextBox1.AppendText("ਉ")
                         GoTo Jump1
