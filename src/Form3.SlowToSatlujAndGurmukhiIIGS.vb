@@ -9,18 +9,17 @@ Partial Public Class Form3
     Sub akhartosatluj1()
         TextBox1.Font = New Font("asees", 10, FontStyle.Regular)
 
-        Dim boo As Integer = 0
+        Dim ExtraLength As Integer = 0
         Dim counter As Integer
-        Dim forecolour As Color
-        Dim ca, catemp2, catemp3 As Char
+        Dim BackColour As Color
         Dim f As Font
-        Dim Sehaj, Sukha, Sukha2 As Integer
-        Dim SehajChar As Integer
+        Dim AkharCode, NextAkharCode, NextNextAkharCode As Integer
+        Dim GlyphCode As Integer
         Dim CharCode, NextCode, NextNextCode As Integer
         Dim TextLength As Integer
-        Dim Form1Text As String
-        Dim forecolo As Color
-        Dim icounter As Integer
+        Dim SourceText As String
+        Dim ForeColour As Color
+        Dim TextAlignment As Integer
 
         ' Both combo boxes need a selection. Otherwise nothing is converted and TextBox2 is not
         ' padded.
@@ -34,17 +33,17 @@ Partial Public Class Form3
             Exit Sub
         End If
 
-        forecolo = Nothing
+        ForeColour = Nothing
 
-        forecolour = Nothing
+        BackColour = Nothing
         f = New Font("asees", 10, FontStyle.Regular)
 
         TextBox1.Clear()
 
         ' Three spaces are appended to a copy of the text so that the look-ahead at counter + 1
         ' and counter + 2 stays inside the string. TextBox2 is left unchanged.
-        Form1Text = TextBox2.Text & "   "
-        TextLength = Len(Form1Text)
+        SourceText = TextBox2.Text & "   "
+        TextLength = Len(SourceText)
 
         ' The loop stops at TextLength - 4. For "ab" the padded length is 5, so counter runs from
         ' 0 to 1, and the padding is used only for look-ahead.
@@ -53,14 +52,12 @@ Partial Public Class Form3
             TextBox2.SelectionStart = counter
             TextBox2.SelectionLength = 1
             f = TextBox2.SelectionFont
-            forecolo = TextBox2.SelectionColor
-            forecolour = TextBox2.SelectionBackColor
+            ForeColour = TextBox2.SelectionColor
+            BackColour = TextBox2.SelectionBackColor
             ' The alignment is held as an Integer and converted back implicitly when it is applied
             ' to TextBox1.
-            icounter = TextBox2.SelectionAlignment
-            ca = Form1Text.Chars(counter)
-
-            CharCode = AscW(ca)
+            TextAlignment = TextBox2.SelectionAlignment
+            CharCode = AscW(SourceText.Chars(counter))
 
             ' When the source font is any GurmukhiLys name, every character is mapped whatever its
             ' own font is. Otherwise only characters in the source font are mapped, and the rest
@@ -69,41 +66,39 @@ Partial Public Class Form3
 Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
 Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
 Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
-                Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
+                AkharCode = FontTables.CharacterMap(_sourceFontIndex, CharCode)
                 ' Mapped codes from 403 to 454 expand to two output characters, taken from columns
                 ' 0 and 1 of ContextualRules and then passed through ShapeMap.
-                If Sehaj > 402 And Sehaj < 455 Then
+                If AkharCode > 402 And AkharCode < 455 Then
 
-                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 0)
-                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
-                    TextBox1.AppendText(ChrW(SehajChar))
+                    GlyphCode = FontTables.ContextualRules(_sourceFontIndex, AkharCode, 0)
+                    GlyphCode = FontTables.ShapeMap(_targetFontIndex, GlyphCode)
+                    TextBox1.AppendText(ChrW(GlyphCode))
 
-                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 1)
-                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
-                    TextBox1.AppendText(ChrW(SehajChar))
+                    GlyphCode = FontTables.ContextualRules(_sourceFontIndex, AkharCode, 1)
+                    GlyphCode = FontTables.ShapeMap(_targetFontIndex, GlyphCode)
+                    TextBox1.AppendText(ChrW(GlyphCode))
 
-                    ' boo = 1 widens the selection set below so that both appended characters get
-                    ' the formatting.
-                    boo = 1
+                    ' ExtraLength = 1 widens the selection set below so that both appended characters
+                    ' get the formatting.
+                    ExtraLength = 1
                     GoTo laststap
                 End If
-                SehajChar = FontTables.ShapeMap(_targetFontIndex, Sehaj)
+                GlyphCode = FontTables.ShapeMap(_targetFontIndex, AkharCode)
 
                 ' counter is never above TextLength - 4, so this test always holds and counter + 2
                 ' is always a valid index.
                 If counter < TextLength - 2 Then
-                    catemp2 = Form1Text.Chars(counter + 1)
-                    NextCode = AscW(catemp2)
-                    Sukha = FontTables.CharacterMap(_sourceFontIndex, NextCode)
-                    catemp3 = Form1Text.Chars(counter + 2)
-                    NextNextCode = AscW(catemp3)
-                    Sukha2 = FontTables.CharacterMap(_sourceFontIndex, NextNextCode)
+                    NextCode = AscW(SourceText.Chars(counter + 1))
+                    NextAkharCode = FontTables.CharacterMap(_sourceFontIndex, NextCode)
+                    NextNextCode = AscW(SourceText.Chars(counter + 2))
+                    NextNextAkharCode = FontTables.CharacterMap(_sourceFontIndex, NextNextCode)
                 End If
 
 
                 ' Pair rules compare mapped codes, not raw characters. The fixed character
                 ' appended here bypasses ShapeMap.
-                If Sehaj = 115 And Sukha = 76 Then
+                If AkharCode = 115 And NextAkharCode = 76 Then
                     TextBox1.AppendText("ô")
                     ' Next adds one more, so the second character of the pair is consumed. For
                     ' example, counter 4 becomes 5 and then 6.
@@ -111,31 +106,31 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
                     ' Jumping to NextChar skips the formatting block, so merged characters get no
                     ' font, colour or alignment from the source.
                     GoTo NextChar
-                ElseIf Sehaj = 75 And Sukha = 76 Then
+                ElseIf AkharCode = 75 And NextAkharCode = 76 Then
                     TextBox1.AppendText("õ")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 103 And Sukha = 76 Then
+                ElseIf AkharCode = 103 And NextAkharCode = 76 Then
                     TextBox1.AppendText("ö")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 106 And Sukha = 76 Then
+                ElseIf AkharCode = 106 And NextAkharCode = 76 Then
                     TextBox1.AppendText("÷")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 80 And Sukha = 76 Then
+                ElseIf AkharCode = 80 And NextAkharCode = 76 Then
                     TextBox1.AppendText("ø")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 108 And Sukha = 76 Then
+                ElseIf AkharCode = 108 And NextAkharCode = 76 Then
                     TextBox1.AppendText("ÿ")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 110 And Sukha = 77 And Sukha2 = 85 Then
+                ElseIf AkharCode = 110 And NextAkharCode = 77 And NextNextAkharCode = 85 Then
                     TextBox1.AppendText("ù")
                     counter = counter + 2
                     GoTo NextChar
-                ElseIf Sehaj = 110 And Sukha = 85 And Sukha2 = 77 Then
+                ElseIf AkharCode = 110 And NextAkharCode = 85 And NextNextAkharCode = 77 Then
                     TextBox1.AppendText("ù")
                     counter = counter + 2
                     GoTo NextChar
@@ -143,18 +138,19 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
                 End If
 
             Else
-                SehajChar = CharCode
+                GlyphCode = CharCode
             End If
-            TextBox1.AppendText(ChrW(SehajChar))
+            TextBox1.AppendText(ChrW(GlyphCode))
 
 laststap:
 
-            ' For example, with an output length of 10 and boo = 1, the selection starts at 8 with
-            ' length 2, which covers the last character or the last two.
-            TextBox1.SelectionStart = TextBox1.Text.Length - 1 - boo
-            TextBox1.SelectionLength = 1 + boo
-            ' boo is reset so that only the next two-character expansion widens the selection.
-            boo = 0
+            ' For example, with an output length of 10 and ExtraLength = 1, the selection starts at 8
+            ' with length 2, which covers the last character or the last two.
+            TextBox1.SelectionStart = TextBox1.Text.Length - 1 - ExtraLength
+            TextBox1.SelectionLength = 1 + ExtraLength
+            ' ExtraLength is reset so that only the next two-character expansion widens the
+            ' selection.
+            ExtraLength = 0
             If f.Name = _sourceFontName Then
                 ' These target fonts are always set Bold. Other targets keep the source
                 ' character's style.
@@ -182,9 +178,9 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
             End If
 
             ' The colours and alignment are applied to the same selection as the font.
-            TextBox1.SelectionColor = forecolo
-            TextBox1.SelectionBackColor = forecolour
-            TextBox1.SelectionAlignment = icounter
+            TextBox1.SelectionColor = ForeColour
+            TextBox1.SelectionBackColor = BackColour
+            TextBox1.SelectionAlignment = TextAlignment
 
 NextChar:
 
@@ -200,17 +196,16 @@ NextChar:
     ''' </summary>
     Sub akhartoGurmukhi_IIGS1()
         Dim counter As Integer
-        Dim forecolour As Color
-        Dim ca, catemp2, catemp3 As Char
+        Dim BackColour As Color
         Dim f As Font
-        Dim Sehaj, Sukha, Sukha2 As Integer
-        Dim SehajChar As Integer
+        Dim AkharCode, NextAkharCode, NextNextAkharCode As Integer
+        Dim GlyphCode As Integer
         Dim OutputChar As Integer
         Dim CharCode, NextCode, NextNextCode As Integer
         Dim TextLength As Integer
-        Dim Form1Text As String
-        Dim forecolo As Color
-        Dim icounter As Integer
+        Dim SourceText As String
+        Dim ForeColour As Color
+        Dim TextAlignment As Integer
 
         If ToolStripComboBox2.SelectedIndex = -1 Then
             MsgBox("Select Font Which You Want To Convert")
@@ -221,16 +216,16 @@ NextChar:
             ToolStripComboBox3.Focus()
             Exit Sub
         End If
-        forecolo = Nothing
+        ForeColour = Nothing
 
-        forecolour = Nothing
+        BackColour = Nothing
         f = New Font("asees", 10, FontStyle.Regular)
 
         TextBox1.Clear()
 
         ' This is the same three-space padding used for look-ahead, on a copy of the text.
-        Form1Text = TextBox2.Text & "   "
-        TextLength = Len(Form1Text)
+        SourceText = TextBox2.Text & "   "
+        TextLength = Len(SourceText)
 
         For counter = 0 To TextLength - 4
             ' The output length before this character's output is appended.
@@ -239,89 +234,85 @@ NextChar:
             TextBox2.SelectionStart = counter
             TextBox2.SelectionLength = 1
             f = TextBox2.SelectionFont
-            forecolo = TextBox2.SelectionColor
-            forecolour = TextBox2.SelectionBackColor
-            icounter = TextBox2.SelectionAlignment
-            ca = Form1Text.Chars(counter)
-
-            CharCode = AscW(ca)
+            ForeColour = TextBox2.SelectionColor
+            BackColour = TextBox2.SelectionBackColor
+            TextAlignment = TextBox2.SelectionAlignment
+            CharCode = AscW(SourceText.Chars(counter))
 
             If f.Name = _sourceFontName Or _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" _
 Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" _
 Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
 Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
-                Sehaj = FontTables.CharacterMap(_sourceFontIndex, CharCode)
+                AkharCode = FontTables.CharacterMap(_sourceFontIndex, CharCode)
                 ' The two-character expansion jumps to laststap, so nothing more is appended for
                 ' that character.
-                If Sehaj > 402 And Sehaj < 455 Then
+                If AkharCode > 402 And AkharCode < 455 Then
 
-                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 0)
-                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
-                    TextBox1.AppendText(ChrW(SehajChar))
+                    GlyphCode = FontTables.ContextualRules(_sourceFontIndex, AkharCode, 0)
+                    GlyphCode = FontTables.ShapeMap(_targetFontIndex, GlyphCode)
+                    TextBox1.AppendText(ChrW(GlyphCode))
 
-                    SehajChar = FontTables.ContextualRules(_sourceFontIndex, Sehaj, 1)
-                    SehajChar = FontTables.ShapeMap(_targetFontIndex, SehajChar)
-                    TextBox1.AppendText(ChrW(SehajChar))
+                    GlyphCode = FontTables.ContextualRules(_sourceFontIndex, AkharCode, 1)
+                    GlyphCode = FontTables.ShapeMap(_targetFontIndex, GlyphCode)
+                    TextBox1.AppendText(ChrW(GlyphCode))
                     GoTo laststap
                 Else
-                    OutputChar = FontTables.ShapeMap(_targetFontIndex, Sehaj)
+                    OutputChar = FontTables.ShapeMap(_targetFontIndex, AkharCode)
                 End If
 
                 If counter < TextLength - 2 Then
-                    catemp2 = Form1Text.Chars(counter + 1)
-                    NextCode = AscW(catemp2)
-                    Sukha = FontTables.CharacterMap(_sourceFontIndex, NextCode)
-                    catemp3 = Form1Text.Chars(counter + 2)
-                    NextNextCode = AscW(catemp3)
-                    Sukha2 = FontTables.CharacterMap(_sourceFontIndex, NextNextCode)
+                    NextCode = AscW(SourceText.Chars(counter + 1))
+                    NextAkharCode = FontTables.CharacterMap(_sourceFontIndex, NextCode)
+                    NextNextCode = AscW(SourceText.Chars(counter + 2))
+                    NextNextAkharCode = FontTables.CharacterMap(_sourceFontIndex, NextNextCode)
                 End If
 
                 ' Pairs are matched on mapped codes. The pair jumps move counter one extra step,
                 ' so both characters are consumed.
-                If Sehaj = 115 And Sukha = 76 Then
+                If AkharCode = 115 And NextAkharCode = 76 Then
                     TextBox1.AppendText("S")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 75 And Sukha = 76 Then
+                ElseIf AkharCode = 75 And NextAkharCode = 76 Then
                     TextBox1.AppendText("Y")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 103 And Sukha = 76 Then
+                ElseIf AkharCode = 103 And NextAkharCode = 76 Then
                     TextBox1.AppendText("q")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 106 And Sukha = 76 Then
+                ElseIf AkharCode = 106 And NextAkharCode = 76 Then
                     TextBox1.AppendText("Q")
                     counter = counter + 1
                     GoTo NextChar
-                ElseIf Sehaj = 80 And Sukha = 76 Then
+                ElseIf AkharCode = 80 And NextAkharCode = 76 Then
                     TextBox1.AppendText("E")
                     counter = counter + 1
                     GoTo NextChar
 
-                ElseIf Sehaj = 402 Then
+                ElseIf AkharCode = 402 Then
                     TextBox1.AppendText("n")
                     TextBox1.AppendText(";")
                     TextBox1.AppendText("U")
                     GoTo NextChar
 
-                ElseIf Sehaj = 8230 Then
+                ElseIf AkharCode = 8230 Then
                     TextBox1.AppendText("¥")
                     TextBox1.AppendText("¥")
                     TextBox1.AppendText("¥")
                     GoTo NextChar
 
-                ElseIf Sehaj = 162 Then
+                ElseIf AkharCode = 162 Then
                     TextBox1.AppendText("a")
                     TextBox1.AppendText(":")
                     GoTo NextChar
 
-                ElseIf Sehaj = 195 Then
+                ElseIf AkharCode = 195 Then
                     TextBox1.AppendText("1")
                     TextBox1.AppendText("X")
                     GoTo NextChar
 
-                ElseIf Sehaj = 197 Then
+                ElseIf AkharCode = 197 Then
                     TextBox1.AppendText("1")
                     TextBox1.AppendText("X")
                     GoTo NextChar
@@ -366,9 +357,9 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
 
             ' The colour and alignment copied from the source character are applied to the current
             ' selection.
-            TextBox1.SelectionColor = forecolo
-            TextBox1.SelectionBackColor = forecolour
-            TextBox1.SelectionAlignment = icounter
+            TextBox1.SelectionColor = ForeColour
+            TextBox1.SelectionBackColor = BackColour
+            TextBox1.SelectionAlignment = TextAlignment
 
 NextChar:
 
