@@ -79,8 +79,8 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
                     GlyphCode = FontTables.ShapeMap(_targetFontIndex, GlyphCode)
                     TextBox1.AppendText(ChrW(GlyphCode))
 
-                    ' ExtraLength = 1 widens the selection set below so that both appended characters
-                    ' get the formatting.
+                    ' ExtraLength = 1 widens the selection set below so that both appended
+                    ' characters get the formatting.
                     ExtraLength = 1
                     GoTo laststap
                 End If
@@ -144,8 +144,8 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
 
 laststap:
 
-            ' For example, with an output length of 10 and ExtraLength = 1, the selection starts at 8
-            ' with length 2, which covers the last character or the last two.
+            ' For example, with an output length of 10 and ExtraLength = 1, the selection starts at
+            ' 8 with length 2, which covers the last character or the last two.
             TextBox1.SelectionStart = TextBox1.Text.Length - 1 - ExtraLength
             TextBox1.SelectionLength = 1 + ExtraLength
             ' ExtraLength is reset so that only the next two-character expansion widens the

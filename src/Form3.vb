@@ -85,10 +85,10 @@ Partial Public Class Form3
         Dim alig As Integer
         Dim foreC As New Color, backC As New Color
         Dim j As Integer
-        Dim s As Char, ca As Font
-        Dim fon As Integer, fon1 As Integer, fon2 As Integer
-        Dim font1 As Integer, font2 As Integer, font3 As Integer
-        Dim out9 As Int32
+        Dim ca As Font
+        Dim akhar As Integer, firstAkhar As Integer, firstGlyph As Integer
+        Dim secondAkhar As Integer, secondGlyph As Integer, glyph As Integer
+        Dim code As Int32
         ca = New Font("asees", 10, FontStyle.Regular)
         Dim Str As String
         ' This loop reads no look-ahead, so the text needs no padding: the source box is left
@@ -107,33 +107,32 @@ Partial Public Class Form3
             foreC = TextBox2.SelectionColor
             backC = TextBox2.SelectionBackColor
             alig = TextBox2.SelectionAlignment
-            s = Str.Chars(j)
-            out9 = AscW(s)
+            code = AscW(Str.Chars(j))
             ' Only characters in the source font are mapped; others are copied unchanged. When the
             ' source font is one of the GurmukhiLys names, every character is mapped whatever its
             ' font.
             If ca.Name = _sourceFontName Or _sourceFontName = "GurmukhiLys-010" Or _sourceFontName = "GurmukhiLys-010Condensed" Or _sourceFontName = "GurmukhiLys-010Italic" Or _sourceFontName = "GurmukhiLys-010Thin" Or _sourceFontName = "GurmukhiLys-010Wide" Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020BoldItaic" Or _sourceFontName = "GurmukhiLys-020Condensed" Or _sourceFontName = "GurmukhiLys-020Thin" Or _sourceFontName = "GurmukhiLys-020Wide" Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
 
-                fon = FontTables.CharacterMap(_sourceFontIndex, out9)
+                akhar = FontTables.CharacterMap(_sourceFontIndex, code)
                 ' Codes 403 to 455 from CharacterMap are paired entries. Rows 0 and 1 of
                 ' ContextualRules give two codes, and each is mapped through ShapeMap for the
                 ' target, so one source character yields two output characters.
-                If fon > 402 And fon < 456 Then
-                    fon1 = FontTables.ContextualRules(_sourceFontIndex, fon, 0)
-                    fon2 = FontTables.ShapeMap(_targetFontIndex, fon1)
-                    TextBox1.AppendText(ChrW(fon2))
-                    font1 = FontTables.ContextualRules(_sourceFontIndex, fon, 1)
-                    font2 = FontTables.ShapeMap(_targetFontIndex, font1)
-                    TextBox1.AppendText(ChrW(font2))
+                If akhar > 402 And akhar < 456 Then
+                    firstAkhar = FontTables.ContextualRules(_sourceFontIndex, akhar, 0)
+                    firstGlyph = FontTables.ShapeMap(_targetFontIndex, firstAkhar)
+                    TextBox1.AppendText(ChrW(firstGlyph))
+                    secondAkhar = FontTables.ContextualRules(_sourceFontIndex, akhar, 1)
+                    secondGlyph = FontTables.ShapeMap(_targetFontIndex, secondAkhar)
+                    TextBox1.AppendText(ChrW(secondGlyph))
                     tracker = 1
                     GoTo jump2
                 End If
-                font3 = FontTables.ShapeMap(_targetFontIndex, fon)
+                glyph = FontTables.ShapeMap(_targetFontIndex, akhar)
             Else
                 ' Characters in any other font keep their code point.
-                font3 = out9
+                glyph = code
             End If
-            TextBox1.AppendText(ChrW(font3))
+            TextBox1.AppendText(ChrW(glyph))
 jump2:
             ' tracker is 1 only after a paired code appended two characters, so the selection
             ' widens to cover both and they get the same font and colours. For example, with 10
@@ -207,13 +206,12 @@ complete:
     End Sub
     Sub akhartoravvi1()
         TextBox1.Font = New Font("Asees", 10, FontStyle.Regular)
-        Dim s As Char, s1 As Char, s2 As Char
 
-        Dim f01 As Integer
-        Dim f10 As Integer, f11 As Integer, f12 As Integer, f14 As Integer
+        Dim akhar As Integer
+        Dim firstUnicode As Integer, nextUnicode As Integer, nextAkhar As Integer, nextNextAkhar As Integer
         Dim alig As Integer
         Dim j As Integer
-        Dim LEE2 As Integer
+        Dim lsize As Integer
 
         Dim Str As String
         Dim ro As Integer, ro1 As Integer
@@ -237,46 +235,45 @@ complete:
         TextBox1.LanguageOption = System.Windows.Forms.RichTextBoxLanguageOptions.AutoFontSizeAdjust
 
 
-        Dim font1 As Integer
-        Dim font2 As Integer
+        Dim nextCode As Integer
+        Dim nextNextCode As Integer
 
-        Dim aee As New Color
-        Dim aee1 As New Color
+        Dim foreC As New Color
+        Dim backC As New Color
 
 
         Dim ca As Font
         ca = New Font("asees", 10, FontStyle.Regular)
-        Dim out9 As Int32
+        Dim code As Int32
 
-        LEE2 = Len(Str)
+        lsize = Len(Str)
         TextBox1.Clear()
 
 
-        ' The loop stops at LEE2 - 4, so none of the three padding spaces is converted. For
-        ' "ab" plus padding, LEE2 = 5 and j runs 0 to 1.
-        For j = 0 To LEE2 - 4
+        ' The loop stops at lsize - 4, so none of the three padding spaces is converted. For
+        ' "ab" plus padding, lsize = 5 and j runs 0 to 1.
+        For j = 0 To lsize - 4
             ' The output length before this character's output is appended.
             Dim outStart As Integer = TextBox1.Text.Length
             TextBox2.SelectionStart = j
             TextBox2.SelectionLength = 1
             ca = TextBox2.SelectionFont
-            aee = TextBox2.SelectionColor
-            aee1 = TextBox2.SelectionBackColor
+            foreC = TextBox2.SelectionColor
+            backC = TextBox2.SelectionBackColor
             alig = TextBox2.SelectionAlignment
-            s = Str.Chars(j)
-            out9 = AscW(s)
+            code = AscW(Str.Chars(j))
 
 
             ' Only characters in the source font go through the tables; the rest keep their code
             ' point and their own font.
             If ca.Name = _sourceFontName Then
 
-                f01 = FontTables.CharacterMap(_sourceFontIndex, out9)
-                If f01 > 402 And f01 < 455 Then
+                akhar = FontTables.CharacterMap(_sourceFontIndex, code)
+                If akhar > 402 And akhar < 455 Then
 
-                    ro = FontTables.ContextualRules(_sourceFontIndex, f01, 0)
-                    f10 = FontTables.ModifierMap(0, ro)
-                    ro1 = FontTables.ContextualRules(_sourceFontIndex, f01, 1)
+                    ro = FontTables.ContextualRules(_sourceFontIndex, akhar, 0)
+                    firstUnicode = FontTables.ModifierMap(0, ro)
+                    ro1 = FontTables.ContextualRules(_sourceFontIndex, akhar, 1)
                     ' Known ro/ro1 pairs from ContextualRules are matched before the general path.
                     ' Each match appends a fixed Gurmukhi sequence and skips the general path's
                     ' ModifierMap output.
@@ -354,7 +351,7 @@ complete:
                     ' General path for a paired code: the first part is emitted through
                     ' ModifierMap, then the second part, unless ro1 is 82 or 162, which have fixed
                     ' sequences.
-                    TextBox1.AppendText(ChrW(f10))
+                    TextBox1.AppendText(ChrW(firstUnicode))
                     If ro1 = 82 Then
                         TextBox1.AppendText("੍")
                         TextBox1.AppendText("ਰ")
@@ -370,25 +367,23 @@ complete:
                     GoTo Jump1
                 End If
 
-                ro = FontTables.ModifierMap(0, f01)
+                ro = FontTables.ModifierMap(0, akhar)
                 ' The look-ahead reads j + 1 and j + 2, which the padding keeps inside the text.
-                If j < LEE2 - 3 Then
-                    s1 = Str.Chars(j + 1)
-                    font1 = AscW(s1)
-                    f12 = FontTables.CharacterMap(_sourceFontIndex, font1)
+                If j < lsize - 3 Then
+                    nextCode = AscW(Str.Chars(j + 1))
+                    nextAkhar = FontTables.CharacterMap(_sourceFontIndex, nextCode)
 
-                    s2 = Str.Chars(j + 2)
-                    font2 = AscW(s2)
-                    f14 = FontTables.CharacterMap(_sourceFontIndex, font2)
+                    nextNextCode = AscW(Str.Chars(j + 2))
+                    nextNextAkhar = FontTables.CharacterMap(_sourceFontIndex, nextNextCode)
 
                 End If
-                If f01 = 162 Then
+                If akhar = 162 Then
                     TextBox1.AppendText("ਾ")
                     TextBox1.AppendText("ਂ")
                     GoTo Jump1
                 End If
                 '   ਨਮੂਂ
-                If f01 = 110 And f12 = 77 And f14 = 85 Then
+                If akhar = 110 And nextAkhar = 77 And nextNextAkhar = 85 Then
                     TextBox1.AppendText("ਨ")
                     TextBox1.AppendText("ੂ")
                     TextBox1.AppendText("ੰ")
@@ -400,7 +395,7 @@ complete:
                 End If
 
                 '   ਨਮੰੂਂ
-                If f01 = 110 And f12 = 77 And f14 = 168 Then
+                If akhar = 110 And nextAkhar = 77 And nextNextAkhar = 168 Then
                     TextBox1.AppendText("ਨ")
                     TextBox1.AppendText("ੂ")
                     TextBox1.AppendText("ੰ")
@@ -410,58 +405,58 @@ complete:
                 End If
 
                 ' ਣਿਆਂ   = E w
-                If f01 = 69 And f12 = 119 Then
+                If akhar = 69 And nextAkhar = 119 Then
                     TextBox1.AppendText("ਆ")
                     j = j + 1
 
                     GoTo Jump1
                 End If
                 ' ਣਿਆਂ   = E  ਂ
-                If f01 = 69 And f12 = 162 Then
+                If akhar = 69 And nextAkhar = 162 Then
                     TextBox1.AppendText("ਆ")
                     TextBox1.AppendText("ਂ")
                     j = j + 1
                     GoTo Jump1
                 End If
                 '  ਇ                     i  e
-                If f01 = 105 And f12 = 101 Then
+                If akhar = 105 And nextAkhar = 101 Then
                     TextBox1.AppendText("ਇ")
                     j = j + 1
                     GoTo Jump1
                 End If
                 '  ਈ
-                If f01 = 101 And f12 = 73 Then
+                If akhar = 101 And nextAkhar = 73 Then
                     TextBox1.AppendText("ਈ")
                     j = j + 1
                     GoTo Jump1
                 End If
                 ' ਉ                    a u
-                If f01 = 97 And f12 = 117 Then
+                If akhar = 97 And nextAkhar = 117 Then
                     TextBox1.AppendText("ਉ")
                     j = j + 1
                     GoTo Jump1
                 End If
                 '    ਊ
-                If f01 = 97 And f12 = 85 Then
+                If akhar = 97 And nextAkhar = 85 Then
                     TextBox1.AppendText("ਊ")
                     j = j + 1
                     GoTo Jump1
                 End If
 
                 '   ਏ                   e y
-                If f01 = 101 And f12 = 121 Then
+                If akhar = 101 And nextAkhar = 121 Then
                     TextBox1.AppendText("ਏ")
                     j = j + 1
                     GoTo Jump1
                 End If
 
                 '   ਐ                   E Y
-                If f01 = 69 And f12 = 89 Then
+                If akhar = 69 And nextAkhar = 89 Then
                     TextBox1.AppendText("ਐ")
                     j = j + 1
                     GoTo Jump1
                 End If
-                If f01 = 69 And f12 = 79 Then
+                If akhar = 69 And nextAkhar = 79 Then
                     TextBox1.AppendText("ਔ")
                     j = j + 1
                     GoTo Jump1
@@ -470,45 +465,45 @@ complete:
 
                 ' These codes stand for subjoined consonants and are written as the virama
                 ' followed by the full consonant.
-                If f01 = 87 Or f01 = 205 Then
+                If akhar = 87 Or akhar = 205 Then
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਵ")
                     GoTo Jump1
                 End If
 
-                If f01 = 206 Then
+                If akhar = 206 Then
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਯ")
                     GoTo Jump1
                 End If
 
-                If f01 = 207 Then
+                If akhar = 207 Then
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਯ")
                     GoTo Jump1
                 End If
 
-                If f01 = 174 Or f01 = 82 Then
+                If akhar = 174 Or akhar = 82 Then
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਰ")
                     GoTo Jump1
                 End If
 
-                If f01 = 402 Then
+                If akhar = 402 Then
                     TextBox1.AppendText("ਨ")
                     TextBox1.AppendText("ੂ")
                     TextBox1.AppendText("ੰ")
                     GoTo Jump1
                 End If
 
-                If f01 = 83 And f12 = 117 Then
+                If akhar = 83 And nextAkhar = 117 Then
                     TextBox1.AppendText("ੁ")
                     TextBox1.AppendText("ੱ")
                     j = j + 1
 
                     GoTo Jump1
                 End If
-                If f01 = 77 And f12 = 82 Then
+                If akhar = 77 And nextAkhar = 82 Then
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਰ")
                     TextBox1.AppendText("ੰ")
@@ -516,17 +511,17 @@ complete:
                     GoTo Jump1
                 End If
 
-                If f01 = 77 And f12 = 85 Then
+                If akhar = 77 And nextAkhar = 85 Then
                     TextBox1.AppendText("ੂ")
                     TextBox1.AppendText("ੰ")
                     j = j + 1
                     GoTo Jump1
 
                 End If
-                ' f12 is the character between the pair. It is emitted first, then the subjoined
-                ' consonant and the vowel sign, and j skips both look-ahead characters.
-                If f01 = 105 And f14 = 82 Then
-                    ro = FontTables.ModifierMap(0, f12)
+                ' nextAkhar is the character between the pair. It is emitted first, then the
+                ' subjoined consonant and the vowel sign, and j skips both look-ahead characters.
+                If akhar = 105 And nextNextAkhar = 82 Then
+                    ro = FontTables.ModifierMap(0, nextAkhar)
                     TextBox1.AppendText(ChrW(ro))
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਰ")
@@ -534,8 +529,8 @@ complete:
                     j = j + 2
                     GoTo Jump1
                 End If
-                If f01 = 105 And f14 = 174 Then
-                    ro = FontTables.ModifierMap(0, f12)
+                If akhar = 105 And nextNextAkhar = 174 Then
+                    ro = FontTables.ModifierMap(0, nextAkhar)
                     TextBox1.AppendText(ChrW(ro))
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਰ")
@@ -544,8 +539,8 @@ complete:
                     GoTo Jump1
                 End If
 
-                If f01 = 105 And f14 = 72 Then
-                    ro = FontTables.ModifierMap(0, f12)
+                If akhar = 105 And nextNextAkhar = 72 Then
+                    ro = FontTables.ModifierMap(0, nextAkhar)
                     TextBox1.AppendText(ChrW(ro))
 
                     TextBox1.AppendText("੍")
@@ -555,13 +550,13 @@ complete:
                     GoTo Jump1
                 End If
 
-                If f01 = 72 Then
+                If akhar = 72 Then
                     TextBox1.AppendText("੍")
                     TextBox1.AppendText("ਹ")
                     GoTo Jump1
                 End If
                 ' Unicode value is calculated here
-                ro = FontTables.ModifierMap(0, f01)
+                ro = FontTables.ModifierMap(0, akhar)
 
                 ' When ModifierMap gives 2623, the next source character is read, mapped and
                 ' appended first. ro is appended after it, so these two characters come out in
@@ -569,17 +564,16 @@ complete:
                 If ro = 2623 Then
 
                     j = j + 1
-                    s = Str.Chars(j)
-                    out9 = AscW(s)
-                    f01 = FontTables.CharacterMap(_sourceFontIndex, out9)
+                    code = AscW(Str.Chars(j))
+                    akhar = FontTables.CharacterMap(_sourceFontIndex, code)
 
-                    f11 = FontTables.ModifierMap(0, f01)
-                    TextBox1.AppendText(ChrW(f11))
+                    nextUnicode = FontTables.ModifierMap(0, akhar)
+                    TextBox1.AppendText(ChrW(nextUnicode))
                 End If
 
 
             Else
-                ro = out9
+                ro = code
             End If
 
             TextBox1.AppendText(ChrW(ro))
@@ -599,8 +593,8 @@ Jump1:
             Else
                 TextBox1.SelectionFont = New Font(ca.Name, ca.Size, ca.Style)
             End If
-            TextBox1.SelectionColor = aee
-            TextBox1.SelectionBackColor = aee1
+            TextBox1.SelectionColor = foreC
+            TextBox1.SelectionBackColor = backC
             TextBox1.SelectionAlignment = alig
         Next
 
