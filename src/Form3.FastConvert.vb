@@ -10,10 +10,10 @@ Partial Public Class Form3
             MsgBox("Select Font in Which You Want To Convert")
             ToolStripComboBox3.Focus()
         Else
-            Dim fth As String
+            Dim startTime As String
             ' The start time is taken before the progress bar and font setup, so those steps fall
             ' inside the interval shown.
-            fth = TimeOfDay
+            startTime = TimeOfDay
             ' From here to the end of the handler, errors are suppressed. An error inside a
             ' conversion routine abandons that routine, and execution resumes after the call; the
             ' error is then shown in place of the times.
@@ -64,42 +64,40 @@ Partial Public Class Form3
                     MsgBox("Select Font in Which You Want To Convert")
                     ToolStripComboBox3.Focus()
                 Else
-                    Dim punj As String
-                    punj = ""
+                    Dim converted As String
+                    converted = ""
                     Dim i As Integer
-                    Dim gak As Integer
-                    Dim x As Integer
-                    Dim ch As Char
-                    Dim h As Integer
+                    Dim akhar As Integer
+                    Dim glyph As Integer
+                    Dim code As Integer
                     For i = 0 To Len(TextBox2.Text) - 1 Step 1
-                        ch = TextBox2.Text.Chars(i)
-                        h = AscW(ch)
-                        gak = FontTables.CharacterMap(_sourceFontIndex, h)
+                        code = AscW(TextBox2.Text.Chars(i))
+                        akhar = FontTables.CharacterMap(_sourceFontIndex, code)
                         ' Codes 403 to 499 are composites: ContextualRules columns 0 and 1 give
                         ' two codes, and each is mapped through ShapeMap for the target. Other
                         ' codes map one to one, and a ShapeMap result of 0 is dropped.
-                        If gak > 402 And gak < 500 Then
-                            x = FontTables.ContextualRules(_sourceFontIndex, gak, 0)
-                            x = FontTables.ShapeMap(_targetFontIndex, x)
-                            punj = punj & ChrW(x)
-                            x = FontTables.ContextualRules(_sourceFontIndex, gak, 1)
-                            x = FontTables.ShapeMap(_targetFontIndex, x)
-                            punj = punj & ChrW(x)
+                        If akhar > 402 And akhar < 500 Then
+                            glyph = FontTables.ContextualRules(_sourceFontIndex, akhar, 0)
+                            glyph = FontTables.ShapeMap(_targetFontIndex, glyph)
+                            converted = converted & ChrW(glyph)
+                            glyph = FontTables.ContextualRules(_sourceFontIndex, akhar, 1)
+                            glyph = FontTables.ShapeMap(_targetFontIndex, glyph)
+                            converted = converted & ChrW(glyph)
                         Else
-                            x = FontTables.ShapeMap(_targetFontIndex, gak)
-                            If x <> 0 Then
-                                punj = punj & ChrW(x)
+                            glyph = FontTables.ShapeMap(_targetFontIndex, akhar)
+                            If glyph <> 0 Then
+                                converted = converted & ChrW(glyph)
                             End If
                         End If
                     Next
-                    TextBox1.Text = punj
+                    TextBox1.Text = converted
 
                     TextBox1.Visible = True
                 End If
             End If
             Form2.Hide()
-            Dim ft As String
-            ft = TimeOfDay()
+            Dim endTime As String
+            endTime = TimeOfDay()
             ' Resets the background of the whole output to white.
             TextBox1.SelectAll()
             TextBox1.SelectionBackColor = Color.White
@@ -107,7 +105,7 @@ Partial Public Class Form3
             If Err.Number > 0 Then
                 MsgBox(Err.Description)
             Else
-                MsgBox(" ਫੌਂਟ ਤਬਦੀਲ ਹੋ ਗਿਆ ਹੈ  " & vbNewLine & " Strat Time " & fth & vbNewLine & " End Time  " & ft)
+                MsgBox(" ਫੌਂਟ ਤਬਦੀਲ ਹੋ ਗਿਆ ਹੈ  " & vbNewLine & " Strat Time " & startTime & vbNewLine & " End Time  " & endTime)
             End If
         End If
     End Sub
@@ -387,22 +385,18 @@ skipall:
     End Sub
     Public Sub ravvitoakhar()
 
-        Dim x As Char
-        Dim x1 As Char
-        Dim x2 As Char
-        Dim x3 As Char
         Dim val As Integer
         Dim val1 As Integer
         Dim val2 As Integer
         Dim val3 As Integer
-        Dim sat1 As Integer
-        Dim sat2 As Integer
-        Dim sat3 As Integer
-        Dim rav1 As Integer
-        Dim rav2 As Integer
-        Dim rav3 As Integer
-        Dim k As Integer
-        Dim m As Integer
+        Dim glyph1 As Integer
+        Dim glyph2 As Integer
+        Dim glyph3 As Integer
+        Dim akhar1 As Integer
+        Dim akhar2 As Integer
+        Dim akhar3 As Integer
+        Dim akhar As Integer
+        Dim glyph As Integer
         Dim n As Integer
         Dim i As Integer
         TextBox1.Visible = True
@@ -424,153 +418,149 @@ skipall:
             c = TextBox2.Text & "    "
             n = Len(c)
             For i = 0 To n - 5 Step 1
-                x = c.Chars(i)
-                val = AscW(x)
-                k = FontTables.ModifierMap(1, val)
-                m = FontTables.ShapeMap(_targetFontIndex, k)
+                val = AscW(c.Chars(i))
+                akhar = FontTables.ModifierMap(1, val)
+                glyph = FontTables.ShapeMap(_targetFontIndex, akhar)
                 ' Lookahead happens while i < n - 4, which holds for every character of the text.
                 If (i < (n - 4)) Then
-                    x1 = c.Chars(i + 1)
-                    val1 = AscW(x1)
-                    rav1 = FontTables.ModifierMap(1, val1)
-                    sat1 = FontTables.ShapeMap(_targetFontIndex, rav1)
+                    val1 = AscW(c.Chars(i + 1))
+                    akhar1 = FontTables.ModifierMap(1, val1)
+                    glyph1 = FontTables.ShapeMap(_targetFontIndex, akhar1)
 
-                    x2 = c.Chars(i + 2)
-                    val2 = AscW(x2)
-                    rav2 = FontTables.ModifierMap(1, val2)
-                    sat2 = FontTables.ShapeMap(_targetFontIndex, rav2)
+                    val2 = AscW(c.Chars(i + 2))
+                    akhar2 = FontTables.ModifierMap(1, val2)
+                    glyph2 = FontTables.ShapeMap(_targetFontIndex, akhar2)
 
-                    x3 = c.Chars(i + 3)
-                    val3 = AscW(x3)
-                    rav3 = FontTables.ModifierMap(1, val3)
-                    sat3 = FontTables.ShapeMap(_targetFontIndex, rav3)
+                    val3 = AscW(c.Chars(i + 3))
+                    akhar3 = FontTables.ModifierMap(1, val3)
+                    glyph3 = FontTables.ShapeMap(_targetFontIndex, akhar3)
                 End If
                 ' Values here are raw code points in decimal. 2622 is &HA3E and 2562 is &HA02, the
                 ' pair akhartoravvi writes for code 162, so they collapse back to 162.
                 If val = 2622 And val1 = 2562 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 162))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 ' This must run before the lone 2566 (&HA06) check below, which would leave the
                 ' &HA02 to be converted on its own.
                 If val = 2566 And val1 = 2562 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 69)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 162))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 ' Independent vowel code points split back into the two legacy codes that
                 ' akhartoravvi joins. For example, 2566 becomes 69 then 119, mirroring the 69/119
                 ' rule there.
                 If val = 2566 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 69)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 119))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2567 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 105)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 101))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2568 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 101)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 73))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2569 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 97)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 117))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2570 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 97)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 85))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2575 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 101)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 121))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2576 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 69)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 89))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2580 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 69)) & ChrW(FontTables.ShapeMap(_targetFontIndex, 79))
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2613 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 87))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2591 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 8224))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2596 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 339))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2600 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 732))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2607 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 206))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2507 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 207))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2586 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 231))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 ' 2637 is &HA4D and 2623 is &HA3F. A consonant, &HA4D, a consonant and &HA3F come
                 ' out as the &HA3F shape first, then the base consonant, then the joined form.
                 ' This has to run before the two-character 2637 rules below, which would
                 ' otherwise leave the &HA3F shape after the cluster.
                 If val1 = 2637 And val2 = 2608 And val3 = 2623 Then
-                    rm = rm & ChrW(sat3) & ChrW(m) & ChrW(FontTables.ShapeMap(_targetFontIndex, 82))
+                    rm = rm & ChrW(glyph3) & ChrW(glyph) & ChrW(FontTables.ShapeMap(_targetFontIndex, 82))
                     i = i + 3
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val1 = 2637 And val2 = 2617 And val3 = 2623 Then
-                    rm = rm & ChrW(sat3) & ChrW(m) & ChrW(FontTables.ShapeMap(_targetFontIndex, 72))
+                    rm = rm & ChrW(glyph3) & ChrW(glyph) & ChrW(FontTables.ShapeMap(_targetFontIndex, 72))
                     i = i + 3
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2608 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 82))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 If val = 2637 And val1 = 2617 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 72))
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
                 ' 2600, 2626 and 2672 are &HA28, &HA42 and &HA70, the sequence akhartoravvi writes
                 ' for code 402, so it collapses back to 402.
                 If val = 2600 And val1 = 2626 And val2 = 2672 Then
                     rm = rm & ChrW(FontTables.ShapeMap(_targetFontIndex, 402))
                     i = i + 2
-                    GoTo print
+                    GoTo skipall
                 End If
                 ' When the next character is 2623 (&HA3F), its shape is written before the current
                 ' character. This reverses the reordering that akhartoravvi does.
                 If val1 = 2623 Then
-                    rm = rm & ChrW(sat1) & ChrW(m)
+                    rm = rm & ChrW(glyph1) & ChrW(glyph)
                     i = i + 1
-                    GoTo print
+                    GoTo skipall
                 End If
-                If m <> 0 Then
-                    rm = rm & ChrW(m)
+                If glyph <> 0 Then
+                    rm = rm & ChrW(glyph)
                 End If
-print:
+skipall:
             Next
             TextBox1.Text = rm
         End If
