@@ -101,13 +101,13 @@ Partial Public Class Form3
 
         ' Any error while loading, such as a file that is not valid RTF, jumps to the same message
         ' shown when the dialog is cancelled.
-        On Error GoTo A
+        On Error GoTo OpenFailed
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
             ' Opened files always go into TextBox2; both save commands write TextBox1.
             TextBox2.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
 
         Else
-A:
+OpenFailed:
             MsgBox("Please Open rtf  files or copy paste your data")
         End If
 
@@ -119,8 +119,8 @@ A:
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
-        ' A file that can't be written jumps to A, where its error is shown.
-        On Error GoTo A
+        ' A file that can't be written jumps to SaveFailed, where its error is shown.
+        On Error GoTo SaveFailed
         ' _saved is 0 until the first Save; after that Save writes straight to _savedFileName
         ' without asking again. Cancelling the dialog saves nothing.
         If (_saved = 0) Then
@@ -136,7 +136,7 @@ A:
             TextBox1.SaveFile(_savedFileName, RichTextBoxStreamType.RichText)
         End If
         Exit Sub
-A:
+SaveFailed:
         MsgBox(Err.Description)
     End Sub
 

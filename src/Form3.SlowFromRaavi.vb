@@ -16,7 +16,7 @@ Partial Public Class Form3
 
         Dim code, code1, code2, code3, akhar, glyph, glyph1, glyph2, glyph3 As Integer
         Dim text As String
-        Dim alignment As TabAlignment
+        Dim alignment As HorizontalAlignment
         Dim f1 As Font
         Dim foreColour As Color
         Dim backColour As Color
@@ -74,109 +74,109 @@ Partial Public Class Form3
                     ' Both characters are consumed, so i skips the nukta.
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 200)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2582 And code1 = 2620 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 201)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2583 And code1 = 2620 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 202)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2588 And code1 = 2620 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 203)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2603 And code1 = 2620 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 204)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2610 And code1 = 2620 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 220)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
 
 
                 ElseIf code = 2566 And code1 = 2562 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 69)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 162)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2622 And code1 = 2562 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 162)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2566 Then
                     ' Independent vowels are written as a carrier glyph plus a sign glyph, so two
                     ' characters are appended for one input character.
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 69)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 119)))
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2567 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 105)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 101)))
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2568 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 101)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 73)))
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2569 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 97)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 117)))
-                    GoTo 3
+                    GoTo FormatOutput
 
 
                 ElseIf code = 2570 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 97)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 85)))
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2575 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 101)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 121)))
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2576 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 69)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 89)))
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2580 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 69)))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 79)))
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2637 And code1 = 2613 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 87)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2637 And code1 = 2591 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 8224)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2637 And code1 = 2596 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 339)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2637 And code1 = 2600 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 732)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2637 And code1 = 2607 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 206)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2637 And code1 = 2507 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 207)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code = 2637 And code1 = 2586 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 231)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
 
 
                 ElseIf code1 = 2637 And code2 = 2608 And code3 = 2623 Then
@@ -184,44 +184,44 @@ Partial Public Class Form3
                     TextBox1.AppendText(ChrW(glyph))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 82)))
                     i = i + 3
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code1 = 2637 And code2 = 2617 And code3 = 2623 Then
                     TextBox1.AppendText(ChrW(glyph3))
                     TextBox1.AppendText(ChrW(glyph))
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 72)))
                     i = i + 3
-                    GoTo 3
+                    GoTo FormatOutput
 
 
                 ElseIf code = 2637 And code1 = 2608 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 82)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 ElseIf code = 2637 And code1 = 2617 Then
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 72)))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
 
 
                 ElseIf code = 2600 And code1 = 2626 And code2 = 2672 Then
                     ' Three input characters collapse into one glyph, so i advances by 2.
                     TextBox1.AppendText(ChrW(FontTables.ShapeMap(_targetFontIndex, 402)))
                     i = i + 2
-                    GoTo 3
+                    GoTo FormatOutput
 
                 ElseIf code1 = 2623 Then
                     TextBox1.AppendText(ChrW(glyph1))
                     TextBox1.AppendText(ChrW(glyph))
                     i = i + 1
-                    GoTo 3
+                    GoTo FormatOutput
                 End If
             Else
                 glyph = code
             End If
 
             TextBox1.AppendText(ChrW(glyph))
-3:
+FormatOutput:
             ' All the glyphs appended for this character are selected so they share the
             ' formatting.
             TextBox1.SelectionStart = outStart

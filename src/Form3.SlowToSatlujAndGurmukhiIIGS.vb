@@ -82,7 +82,7 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
                     ' ExtraLength = 1 widens the selection set below so that both appended
                     ' characters get the formatting.
                     ExtraLength = 1
-                    GoTo laststap
+                    GoTo FormatOutput
                 End If
                 GlyphCode = FontTables.ShapeMap(_targetFontIndex, AkharCode)
 
@@ -142,7 +142,7 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
             End If
             TextBox1.AppendText(ChrW(GlyphCode))
 
-laststap:
+FormatOutput:
 
             ' For example, with an output length of 10 and ExtraLength = 1, the selection starts at
             ' 8 with length 2, which covers the last character or the last two.
@@ -244,8 +244,8 @@ Or _sourceFontName = "GurmukhiLys-020" Or _sourceFontName = "GurmukhiLys-020Bold
 Or _sourceFontName = "GurmukhiLys-030" Or _sourceFontName = "GurmukhiLys-030Condensed" Or _sourceFontName = "GurmukhiLys-030Thin" Or _sourceFontName = "GurmukhiLys-030Wide" _
 Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Condensed" Or _sourceFontName = "GurmukhiLys-040Wide" Then
                 AkharCode = FontTables.CharacterMap(_sourceFontIndex, CharCode)
-                ' The two-character expansion jumps to laststap, so nothing more is appended for
-                ' that character.
+                ' The two-character expansion jumps to FormatOutput, so nothing more is appended
+                ' for that character.
                 If AkharCode > 402 And AkharCode < 455 Then
 
                     GlyphCode = FontTables.ContextualRules(_sourceFontIndex, AkharCode, 0)
@@ -255,7 +255,7 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
                     GlyphCode = FontTables.ContextualRules(_sourceFontIndex, AkharCode, 1)
                     GlyphCode = FontTables.ShapeMap(_targetFontIndex, GlyphCode)
                     TextBox1.AppendText(ChrW(GlyphCode))
-                    GoTo laststap
+                    GoTo FormatOutput
                 Else
                     OutputChar = FontTables.ShapeMap(_targetFontIndex, AkharCode)
                 End If
@@ -326,7 +326,7 @@ Or _sourceFontName = "GurmukhiLys-040" Or _sourceFontName = "GurmukhiLys-040Cond
             End If
             TextBox1.AppendText(ChrW(OutputChar))
 
-laststap:
+FormatOutput:
             ' Everything appended for this character is selected.
             TextBox1.SelectionStart = OutputStart
             TextBox1.SelectionLength = TextBox1.Text.Length - OutputStart

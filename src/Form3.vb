@@ -125,7 +125,7 @@ Partial Public Class Form3
                     secondGlyph = FontTables.ShapeMap(_targetFontIndex, secondAkhar)
                     TextBox1.AppendText(ChrW(secondGlyph))
                     tracker = 1
-                    GoTo jump2
+                    GoTo FormatOutput
                 End If
                 glyph = FontTables.ShapeMap(_targetFontIndex, akhar)
             Else
@@ -133,7 +133,7 @@ Partial Public Class Form3
                 glyph = code
             End If
             TextBox1.AppendText(ChrW(glyph))
-jump2:
+FormatOutput:
             ' tracker is 1 only after a paired code appended two characters, so the selection
             ' widens to cover both and they get the same font and colours. For example, with 10
             ' characters in TextBox1 and tracker = 1, the selection is start 8, length 2. The
