@@ -15,15 +15,15 @@ Partial Public Class Form3
         TextBox1.LanguageOption = RichTextBoxLanguageOptions.AutoFontSizeAdjust
 
         Dim code, code1, code2, code3, akhar, glyph, glyph1, glyph2, glyph3 As Integer
-        Dim text As String
+        Dim sourceText As String
         Dim alignment As HorizontalAlignment
         Dim f1 As Font
         Dim foreColour As Color
         Dim backColour As Color
         f1 = New System.Drawing.Font("asees", 10, FontStyle.Regular)
         ' This padding goes on a local copy only, so the source box is left unchanged.
-        text = TextBox2.Text & "   "
-        Dim textLength As Integer = Len(text)
+        sourceText = TextBox2.Text & "   "
+        Dim textLength As Integer = Len(sourceText)
 
 
         TextBox1.Clear()
@@ -39,7 +39,7 @@ Partial Public Class Form3
             foreColour = TextBox2.SelectionColor
             backColour = TextBox2.SelectionBackColor
             alignment = TextBox2.SelectionAlignment
-            code = AscW(text(i))
+            code = AscW(sourceText(i))
             ' Only characters in the source font are converted. Any other character is copied
             ' unchanged with its own font.
             If f1.Name = _sourceFontName Then
@@ -51,17 +51,17 @@ Partial Public Class Form3
                 ' The next three characters are mapped while the third of them lies within the
                 ' padded text, so the last character of the text gets its own look-ahead too.
                 If i < textLength - 3 Then
-                    code1 = AscW(text(i + 1))
+                    code1 = AscW(sourceText(i + 1))
                     akhar = FontTables.ModifierMap(1, code1)
                     glyph1 = FontTables.ShapeMap(_targetFontIndex, akhar)
 
 
-                    code2 = AscW(text(i + 2))
+                    code2 = AscW(sourceText(i + 2))
                     akhar = FontTables.ModifierMap(1, code2)
                     glyph2 = FontTables.ShapeMap(_targetFontIndex, akhar)
 
 
-                    code3 = AscW(text(i + 3))
+                    code3 = AscW(sourceText(i + 3))
                     akhar = FontTables.ModifierMap(1, code3)
                     glyph3 = FontTables.ShapeMap(_targetFontIndex, akhar)
                 End If

@@ -21,8 +21,7 @@ Partial Public Class Form3
         Dim ForeColour As Color
         Dim TextAlignment As Integer
 
-        ' Both combo boxes need a selection. Otherwise nothing is converted and TextBox2 is not
-        ' padded.
+        ' Both combo boxes need a selection. Otherwise nothing is converted.
         If ToolStripComboBox2.SelectedIndex = -1 Then
             MsgBox("Select Font Which You Want To Convert")
             ToolStripComboBox2.Focus()
